@@ -1,0 +1,1120 @@
+using DevExpress.Data.Filtering;
+using DevExpress.Utils;
+using DevExpress.XtraEditors;
+using DevExpress.XtraEditors.Controls;
+using DevExpress.XtraGrid;
+using DevExpress.XtraGrid.Columns;
+using DevExpress.XtraGrid.Views.Base;
+using DevExpress.XtraGrid.Views.Grid;
+using DevExpress.XtraPrinting;
+using DevExpress.XtraReports.UI;
+using braretia.Eng.Hol;
+using System.Runtime.CompilerServices;
+using System.Windows.Forms;
+using Microsoft.VisualBasic.CompilerServices;
+
+namespace CaldeTec
+{
+    [DesignerGenerated()]
+    public partial class rptDataSheet_TS_WinterSummer_BP : XtraReport
+    {
+        /// <summary>
+        /// Each control on this data sheet is exposed through an internal virtual property over its
+        /// own backing field. The property does nothing but read and write that field. It raises no
+        /// event, checks nothing and attaches no handlers, so assigning null is stored as is, and
+        /// assigning the same control again changes nothing.
+        /// </summary>
+        internal virtual XRTableCell XrTableCell119
+        {
+            // The getter takes no lock, so reads never wait on a setter. Reference assignment is
+            // atomic in .NET, so a concurrent read sees either the old control or the new one,
+            // never a torn value.
+            get
+            {
+                return _XrTableCell119;
+            }
+
+            // MethodImplOptions.Synchronized on an instance accessor locks the report instance
+            // itself for the duration of the set. Any other code that locks this report object
+            // will contend with these setters, so avoid taking a long-held lock on the report.
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                // The plain field store is the whole setter. A replaced control stays in whatever
+                // band or table holds it unless it is also removed there.
+                _XrTableCell119 = value;
+            }
+        }
+
+        internal virtual XRTableCell XrTableCell120
+        {
+            get
+            {
+                return _XrTableCell120;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrTableCell120 = value;
+            }
+        }
+
+        /// <summary>
+        /// The property name is the key other code uses to reach this label. Renaming it breaks
+        /// every caller that fills the exchanger type.
+        /// </summary>
+        internal virtual XRLabel XrLblExchanger_Type
+        {
+            get
+            {
+                return _XrLblExchanger_Type;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLblExchanger_Type = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel7
+        {
+            get
+            {
+                return _XrLabel7;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel7 = value;
+            }
+        }
+
+        /// <summary>
+        /// The page footer band carries the program name, file and software versions, licensee and
+        /// timestamp labels. Swapping this band without moving those labels drops the footer text
+        /// from every page.
+        /// </summary>
+        internal virtual PageFooterBand PageFooter
+        {
+            get
+            {
+                return _PageFooter;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _PageFooter = value;
+            }
+        }
+
+        internal virtual XRPictureBox XrPictureBox3
+        {
+            get
+            {
+                return _XrPictureBox3;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrPictureBox3 = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel15
+        {
+            get
+            {
+                return _XrLabel15;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel15 = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel14
+        {
+            get
+            {
+                return _XrLabel14;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel14 = value;
+            }
+        }
+
+        /// <summary>
+        /// Total price and total weight are separate labels from their captions. Only the value
+        /// labels need to be written when the report is filled.
+        /// </summary>
+        internal virtual XRLabel XrLblTotalPrice
+        {
+            get
+            {
+                return _XrLblTotalPrice;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLblTotalPrice = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel13
+        {
+            get
+            {
+                return _XrLabel13;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel13 = value;
+            }
+        }
+
+        internal virtual XRLabel XrLblTotalWeight
+        {
+            get
+            {
+                return _XrLblTotalWeight;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLblTotalWeight = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel11
+        {
+            get
+            {
+                return _XrLabel11;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel11 = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel8
+        {
+            get
+            {
+                return _XrLabel8;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel8 = value;
+            }
+        }
+
+        /// <summary>
+        /// Barometric pressure has its own label, so the printed pressure stays separate from the
+        /// other selection values.
+        /// </summary>
+        internal virtual XRLabel XrLblBarometricPressure
+        {
+            get
+            {
+                return _XrLblBarometricPressure;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLblBarometricPressure = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel12
+        {
+            get
+            {
+                return _XrLabel12;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel12 = value;
+            }
+        }
+
+        internal virtual XRLabel XrLblExchanger_QuantityAndSizes
+        {
+            get
+            {
+                return _XrLblExchanger_QuantityAndSizes;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLblExchanger_QuantityAndSizes = value;
+            }
+        }
+
+        internal virtual XRLabel XrLblExchanger_Quantity
+        {
+            get
+            {
+                return _XrLblExchanger_Quantity;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLblExchanger_Quantity = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel10
+        {
+            get
+            {
+                return _XrLabel10;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel10 = value;
+            }
+        }
+
+        internal virtual XRPictureBox XrPictureBox4
+        {
+            get
+            {
+                return _XrPictureBox4;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrPictureBox4 = value;
+            }
+        }
+
+        /// <summary>
+        /// The bypass width and the total width are held in separate labels. The report shows
+        /// whatever text each is given and does not add or check the widths against each other.
+        /// </summary>
+        internal virtual XRLabel XrLblExchanger_Bypass_With
+        {
+            get
+            {
+                return _XrLblExchanger_Bypass_With;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLblExchanger_Bypass_With = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel23
+        {
+            get
+            {
+                return _XrLabel23;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel23 = value;
+            }
+        }
+
+        internal virtual XRLabel XrLblExchanger_Width
+        {
+            get
+            {
+                return _XrLblExchanger_Width;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLblExchanger_Width = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel21
+        {
+            get
+            {
+                return _XrLabel21;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel21 = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel16
+        {
+            get
+            {
+                return _XrLabel16;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel16 = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel17
+        {
+            get
+            {
+                return _XrLabel17;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel17 = value;
+            }
+        }
+
+        internal virtual XRLabel XrLblExchanger_Length
+        {
+            get
+            {
+                return _XrLblExchanger_Length;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLblExchanger_Length = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel19
+        {
+            get
+            {
+                return _XrLabel19;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel19 = value;
+            }
+        }
+
+        internal virtual XRLabel XrLblExchanger_Height
+        {
+            get
+            {
+                return _XrLblExchanger_Height;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLblExchanger_Height = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel22
+        {
+            get
+            {
+                return _XrLabel22;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel22 = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel20
+        {
+            get
+            {
+                return _XrLabel20;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel20 = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel18
+        {
+            get
+            {
+                return _XrLabel18;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel18 = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel9
+        {
+            get
+            {
+                return _XrLabel9;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel9 = value;
+            }
+        }
+
+        /// <summary>
+        /// Rated capacity and efficiency are separate labels, so a caller can fill one without the
+        /// other. A label that is never written prints its design-time text.
+        /// </summary>
+        internal virtual XRLabel XrLblNorm308_Capacity
+        {
+            get
+            {
+                return _XrLblNorm308_Capacity;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLblNorm308_Capacity = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel24
+        {
+            get
+            {
+                return _XrLabel24;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel24 = value;
+            }
+        }
+
+        internal virtual XRLabel XrLblNorm308_Efficiency
+        {
+            get
+            {
+                return _XrLblNorm308_Efficiency;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLblNorm308_Efficiency = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel28
+        {
+            get
+            {
+                return _XrLabel28;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel28 = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel26
+        {
+            get
+            {
+                return _XrLabel26;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel26 = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel31
+        {
+            get
+            {
+                return _XrLabel31;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel31 = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel30
+        {
+            get
+            {
+                return _XrLabel30;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel30 = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel29
+        {
+            get
+            {
+                return _XrLabel29;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel29 = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel27
+        {
+            get
+            {
+                return _XrLabel27;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel27 = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel25
+        {
+            get
+            {
+                return _XrLabel25;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel25 = value;
+            }
+        }
+
+        internal virtual XRPictureBox XrPictureBox2
+        {
+            get
+            {
+                return _XrPictureBox2;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrPictureBox2 = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel32
+        {
+            get
+            {
+                return _XrLabel32;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel32 = value;
+            }
+        }
+
+        /// <summary>
+        /// Opening height sits beside the exchanger length, width and height labels. Each dimension
+        /// is written on its own.
+        /// </summary>
+        internal virtual XRLabel XrLblExchanger_OpeningHeight
+        {
+            get
+            {
+                return _XrLblExchanger_OpeningHeight;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLblExchanger_OpeningHeight = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel34
+        {
+            get
+            {
+                return _XrLabel34;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel34 = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel33
+        {
+            get
+            {
+                return _XrLabel33;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel33 = value;
+            }
+        }
+
+        internal virtual XRLabel XrLblExchanger_Total_With
+        {
+            get
+            {
+                return _XrLblExchanger_Total_With;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLblExchanger_Total_With = value;
+            }
+        }
+
+        internal virtual XRLabel XrLabel36
+        {
+            get
+            {
+                return _XrLabel36;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLabel36 = value;
+            }
+        }
+
+        /// <summary>
+        /// Table rows own their cells. Replacing a row through this property does not move the
+        /// cells that the cell properties below still point to.
+        /// </summary>
+        internal virtual XRTableRow XrTableRow21
+        {
+            get
+            {
+                return _XrTableRow21;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrTableRow21 = value;
+            }
+        }
+
+        internal virtual XRTableCell XrTableCell121
+        {
+            get
+            {
+                return _XrTableCell121;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrTableCell121 = value;
+            }
+        }
+
+        internal virtual XRTableCell XrTableCell122
+        {
+            get
+            {
+                return _XrTableCell122;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrTableCell122 = value;
+            }
+        }
+
+        internal virtual XRTableCell XrTableCell123
+        {
+            get
+            {
+                return _XrTableCell123;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrTableCell123 = value;
+            }
+        }
+
+        internal virtual XRTableCell XrTableCell124
+        {
+            get
+            {
+                return _XrTableCell124;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrTableCell124 = value;
+            }
+        }
+
+        internal virtual XRTableCell XrTableCell125
+        {
+            get
+            {
+                return _XrTableCell125;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrTableCell125 = value;
+            }
+        }
+
+        internal virtual XRTableCell XrTableCell126
+        {
+            get
+            {
+                return _XrTableCell126;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrTableCell126 = value;
+            }
+        }
+
+        internal virtual XRTableRow XrTableRow22
+        {
+            get
+            {
+                return _XrTableRow22;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrTableRow22 = value;
+            }
+        }
+
+        internal virtual XRTableCell XrTableCell127
+        {
+            get
+            {
+                return _XrTableCell127;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrTableCell127 = value;
+            }
+        }
+
+        internal virtual XRTableCell XrTableCell128
+        {
+            get
+            {
+                return _XrTableCell128;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrTableCell128 = value;
+            }
+        }
+
+        internal virtual XRTableCell XrTableCell129
+        {
+            get
+            {
+                return _XrTableCell129;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrTableCell129 = value;
+            }
+        }
+
+        internal virtual XRTableCell XrTableCell130
+        {
+            get
+            {
+                return _XrTableCell130;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrTableCell130 = value;
+            }
+        }
+
+        internal virtual XRTableCell XrTableCell131
+        {
+            get
+            {
+                return _XrTableCell131;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrTableCell131 = value;
+            }
+        }
+
+        internal virtual XRTableCell XrTableCell132
+        {
+            get
+            {
+                return _XrTableCell132;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrTableCell132 = value;
+            }
+        }
+
+        /// <summary>
+        /// The timestamp label shows only the text it is given. The report does not read the clock
+        /// itself.
+        /// </summary>
+        internal virtual XRLabel XrLblDateTimeStamp
+        {
+            get
+            {
+                return _XrLblDateTimeStamp;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLblDateTimeStamp = value;
+            }
+        }
+
+        /// <summary>
+        /// The licensee label prints whatever name the caller assigns. An empty assignment leaves
+        /// the footer slot blank.
+        /// </summary>
+        internal virtual XRLabel XrLblLicensedTo
+        {
+            get
+            {
+                return _XrLblLicensedTo;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLblLicensedTo = value;
+            }
+        }
+
+        internal virtual XRLabel XrLblSoftwareVersion
+        {
+            get
+            {
+                return _XrLblSoftwareVersion;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLblSoftwareVersion = value;
+            }
+        }
+
+        internal virtual XRLabel XrLblFileVersion
+        {
+            get
+            {
+                return _XrLblFileVersion;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLblFileVersion = value;
+            }
+        }
+
+        internal virtual XRLabel XrLblProgramName
+        {
+            get
+            {
+                return _XrLblProgramName;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrLblProgramName = value;
+            }
+        }
+
+        internal virtual XRTableRow XrTableRow23
+        {
+            get
+            {
+                return _XrTableRow23;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrTableRow23 = value;
+            }
+        }
+
+        /// <summary>
+        /// This cell is named for its content, unlike the numbered cells around it, so other code
+        /// can address it directly. Keep the name stable when editing the table.
+        /// </summary>
+        internal virtual XRTableCell XrTableCell_PressDiffOnDP
+        {
+            get
+            {
+                return _XrTableCell_PressDiffOnDP;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrTableCell_PressDiffOnDP = value;
+            }
+        }
+
+        /// <summary>
+        /// The numbered cells carry no meaning in their names. Find what each one shows from the
+        /// table layout before writing to it.
+        /// </summary>
+        internal virtual XRTableCell XrTableCell134
+        {
+            get
+            {
+                return _XrTableCell134;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrTableCell134 = value;
+            }
+        }
+
+        internal virtual XRTableCell XrTableCell135
+        {
+            get
+            {
+                return _XrTableCell135;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrTableCell135 = value;
+            }
+        }
+
+        internal virtual XRTableCell XrTableCell136
+        {
+            get
+            {
+                return _XrTableCell136;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrTableCell136 = value;
+            }
+        }
+
+        internal virtual XRTableCell XrTableCell137
+        {
+            get
+            {
+                return _XrTableCell137;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _XrTableCell137 = value;
+            }
+        }
+    }
+}

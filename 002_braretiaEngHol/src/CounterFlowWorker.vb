@@ -2316,8 +2316,8 @@ Public Class CounterFlowWorker
             .OEtatAL2 = Helper.RMe(dEDegreeExchangeS, 2)
             .OEtafZL1 = Helper.RMe(dSExchangeMoistW, 2)
             .OEtafAL1 = Helper.RMe(dEExchangeMoistDegreeW, 2)
-            .OEtafZL2 = Helper.RMe(dSExchangeMoistS, 2)
-            .OEtafAL2 = Helper.RMe(dEExchangeMoistDegreeS, 2)
+            .OEtafZL2 = Helper.RMe(dSExchangeMoistDegreeS, 2)
+            .OEtafAL2 = Helper.RMe(dEExchangeMoistS, 2)
             'Wenn .OEtafZL1 = 0 
             If .OEtafZL1 = 0 Then .OEtafZL1 = .OEtatZL1
             If .OEtafZL2 = 0 Then .OEtafZL2 = .OEtatZL2
@@ -2583,9 +2583,9 @@ Public Class CounterFlowWorker
             Entalpi = 1.006 * t + wTx * (2501 + 1.8 * t)
         Else
             If (t >= 0) Then
-                Entalpi = 1.006 * t + wx * (2501 + 1.8 * t) + 4.19 * t
+                Entalpi = 1.006 * t + wx * (2501 + 1.8 * t) + (wTx - wx) * 4.19 * t
             Else
-                Entalpi = 1.006 * t + wx * (2501 + 1.8 * t) * (wTx - wx) * (2.05 * t - 334)
+                Entalpi = 1.006 * t + wx * (2501 + 1.8 * t) + (wTx - wx) * (2.05 * t - 334)
             End If
         End If
     End Function

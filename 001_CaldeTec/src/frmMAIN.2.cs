@@ -1,10 +1,8 @@
 using System;
 using System.Windows.Forms;
-using DevExpress.XtraReports;
 using DevExpress.XtraReports.UI;
 using braretia.Eng.Hol;
 using CaldeTec.My;
-using DevExpress.LookAndFeel;
 using System.Diagnostics;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;

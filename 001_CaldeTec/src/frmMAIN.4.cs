@@ -445,12 +445,12 @@ namespace CaldeTec
                                         }
                                 }
 
-                                // The EN308 pass runs only for Winter or Both. The NORMAL and
-                                // STANDARD passes always follow.
+                                // The EN308 pass runs only for Winter or WinterSummer. The NORMAL
+                                // and STANDARD passes always follow.
                                 switch (CalculateForSeason)
                                 {
                                     case Season.Winter:
-                                    case Season.Both:
+                                    case Season.WinterSummer:
                                         {
                                             // Each pass runs PrepareOpt before a nested
                                             // CalculateWTW, because the calculate step reads the

@@ -5,7 +5,6 @@ using System.Diagnostics;
 using System.Linq;
 using System.Runtime.CompilerServices;
 using System.Windows.Forms;
-using DevExpress.XtraGrid.Views.BandedGrid;
 using DevExpress.XtraEditors;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;

@@ -77,6 +77,30 @@ namespace CaldeTec
             }
         }
 
+        internal virtual CheckEdit chkProposeType_TS
+        {
+            get
+            {
+                return this._chkProposeType_TS;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                EventHandler CheckedChangedEventHandler = this.chkProposeType_TS_CheckedChanged;
+                if (this._chkProposeType_TS != null)
+                {
+                    this._chkProposeType_TS.CheckedChanged -= CheckedChangedEventHandler;
+                }
+
+                this._chkProposeType_TS = value;
+                if (this._chkProposeType_TS != null)
+                {
+                    this._chkProposeType_TS.CheckedChanged += CheckedChangedEventHandler;
+                }
+            }
+        }
+
         internal virtual CheckEdit chkProposeType_TSK
         {
             get

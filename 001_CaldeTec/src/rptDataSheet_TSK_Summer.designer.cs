@@ -7,6 +7,7 @@
 #pragma warning disable BC42355
 namespace CaldeTec {
 public partial class rptDataSheet_TSK_Summer : DevExpress.XtraReports.UI.XtraReport {
+	public Data_Exchanger exchanger { get; set; }
 
 	internal virtual DevExpress.XtraReports.UI.XRTableCell XrTableCell77 { get; set; }
 

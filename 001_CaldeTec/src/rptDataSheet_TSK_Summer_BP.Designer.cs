@@ -2,6 +2,7 @@ namespace CaldeTec
 {
     public partial class rptDataSheet_TSK_Summer_BP : DevExpress.XtraReports.UI.XtraReport
     {
+        public Data_Exchanger exchanger { get; set; }
         internal virtual DevExpress.XtraReports.UI.XRTableCell XrTableCell77 { get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)] set; }
         internal virtual DevExpress.XtraReports.UI.XRTableCell XrTableCell78 { get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)] set; }
         internal virtual DevExpress.XtraReports.UI.XRTableRow XrTableRow14 { get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)] set; }

@@ -1,6 +1,5 @@
 namespace CaldeTec
 {
-    [global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated()]
     public partial class rptDataSheet_TS_Summer : DevExpress.XtraReports.UI.XtraReport
     {
         internal virtual DevExpress.XtraReports.UI.XRTableCell XrTableCell76 { get; set; }

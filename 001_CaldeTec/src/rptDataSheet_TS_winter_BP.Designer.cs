@@ -1,9 +1,12 @@
+using DevExpress.XtraReports.UI;
+using System.Drawing;
 namespace CaldeTec
 {
 
     [Microsoft.VisualBasic.CompilerServices.DesignerGenerated()]
     public partial class rptDataSheet_TS_winter_BP : DevExpress.XtraReports.UI.XtraReport
     {
+        public Data_Exchanger exchanger { get; set; }
 
         internal virtual DevExpress.XtraReports.UI.XRTableCell XrTableCell75
         {
@@ -528,6 +531,272 @@ namespace CaldeTec
             get { return _XrLabel23; }
             [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
             set { _XrLabel23 = value; }
+        }
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell75;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell78;
+        private DevExpress.XtraReports.UI.XRTableRow _XrTableRow14;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell79;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell80;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell81;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell84;
+        private DevExpress.XtraReports.UI.XRTableRow _XrTableRow15;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell85;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell86;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell87;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell90;
+        private DevExpress.XtraReports.UI.XRTableRow _XrTableRow16;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell91;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell92;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell93;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell96;
+        private DevExpress.XtraReports.UI.XRTableRow _XrTableRow17;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell97;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell98;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell99;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell102;
+        private DevExpress.XtraReports.UI.XRTableRow _XrTableRow18;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell103;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell104;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell105;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell108;
+        private DevExpress.XtraReports.UI.XRTableRow _XrTableRow19;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell109;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell110;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell111;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell114;
+        private DevExpress.XtraReports.UI.XRTableRow _XrTableRow20;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell115;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell116;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell117;
+        private DevExpress.XtraReports.UI.XRTableCell _XrTableCell120;
+        private DevExpress.XtraReports.UI.XRLabel _XrLblExchanger_Type;
+        private DevExpress.XtraReports.UI.XRLabel _XrLabel7;
+        private DevExpress.XtraReports.UI.PageFooterBand _PageFooter;
+        private DevExpress.XtraReports.UI.XRPictureBox _XrPictureBox3;
+        private DevExpress.XtraReports.UI.XRLabel _XrLabel14;
+        private DevExpress.XtraReports.UI.XRLabel _XrLblTotalPrice;
+        private DevExpress.XtraReports.UI.XRLabel _XrLabel13;
+        private DevExpress.XtraReports.UI.XRLabel _XrLblTotalWeight;
+        private DevExpress.XtraReports.UI.XRLabel _XrLabel11;
+        private DevExpress.XtraReports.UI.XRLabel _XrLabel8;
+        private DevExpress.XtraReports.UI.XRLabel _XrLblBarometricPressure;
+        private DevExpress.XtraReports.UI.XRLabel _XrLabel12;
+        private DevExpress.XtraReports.UI.XRLabel _XrLblExchanger_QuantityAndSizes;
+        private DevExpress.XtraReports.UI.XRLabel _XrLblExchanger_Quantity;
+        private DevExpress.XtraReports.UI.XRLabel _XrLabel10;
+        private DevExpress.XtraReports.UI.XRPictureBox _XrPictureBox4;
+        private DevExpress.XtraReports.UI.XRLabel _XrLblNorm308_Capacity;
+        private DevExpress.XtraReports.UI.XRLabel _XrLabel24;
+        private DevExpress.XtraReports.UI.XRLabel _XrLblNorm308_Efficiency;
+        private DevExpress.XtraReports.UI.XRLabel _XrLabel28;
+        private DevExpress.XtraReports.UI.XRLabel _XrLabel26;
+        private DevExpress.XtraReports.UI.XRLabel _XrLabel31;
+        private DevExpress.XtraReports.UI.XRLabel _XrLabel30;
+        private DevExpress.XtraReports.UI.XRLabel _XrLabel29;
+        private DevExpress.XtraReports.UI.XRLabel _XrLabel27;
+        private DevExpress.XtraReports.UI.XRLabel _XrLabel25;
+        private DevExpress.XtraReports.UI.XRPictureBox _XrPictureBox2;
+        private DevExpress.XtraReports.UI.XRLabel _XrLblExchanger_Height;
+        private DevExpress.XtraReports.UI.XRLabel _XrLabel36;
+        private DevExpress.XtraReports.UI.XRLabel _XrLabel32;
+        private DevExpress.XtraReports.UI.XRLabel _XrLblExchanger_OpeningHeight;
+        private DevExpress.XtraReports.UI.XRLabel _XrLabel34;
+        private DevExpress.XtraReports.UI.XRLabel _XrLabel22;
+        private DevExpress.XtraReports.UI.XRLabel _XrLabel20;
+        private DevExpress.XtraReports.UI.XRLabel _XrLabel18;
+        private DevExpress.XtraReports.UI.XRLabel _XrLblExchanger_Total_With;
+        private DevExpress.XtraReports.UI.XRLabel _XrLabel9;
+        private DevExpress.XtraReports.UI.XRLabel _XrLabel23;
+
+        public rptDataSheet_TS_winter_BP()
+        {
+            InitializeComponent();
+        }
+
+        internal virtual XRLabel XrLabel1 { get; set; }
+        internal virtual TopMarginBand TopMargin { get; set; }
+        internal virtual ReportHeaderBand ReportHeader { get; set; }
+        internal virtual DetailBand Detail { get; set; }
+        internal virtual BottomMarginBand BottomMargin { get; set; }
+        internal virtual XRLabel XrLblExchanger_Width { get; set; }
+        internal virtual XRLabel XrLblExchanger_Length { get; set; }
+        internal virtual XRLabel XrLblExchanger_Bypass_With { get; set; }
+        internal virtual XRTable XrTable1 { get; set; }
+        internal virtual XRTable XrTable2 { get; set; }
+        internal virtual XRTableRow XrTableRow1 { get; set; }
+        internal virtual XRTableCell XrTableCell1 { get; set; }
+        internal virtual XRTableCell XrTableCell2 { get; set; }
+        internal virtual XRTableCell XrTableCell3 { get; set; }
+        internal virtual XRTableCell XrTableCell6 { get; set; }
+        internal virtual XRTableRow XrTableRow2 { get; set; }
+        internal virtual XRTableCell XrTableCell7 { get; set; }
+        internal virtual XRTableCell XrTableCell8 { get; set; }
+        internal virtual XRTableCell XrTableCell9 { get; set; }
+        internal virtual XRTableCell XrTableCell12 { get; set; }
+        internal virtual XRTableRow XrTableRow3 { get; set; }
+        internal virtual XRTableCell XrTableCell13 { get; set; }
+        internal virtual XRTableCell XrTableCell14 { get; set; }
+        internal virtual XRTableCell XrTableCell15 { get; set; }
+        internal virtual XRTableCell XrTableCell18 { get; set; }
+        internal virtual XRTableRow XrTableRow4 { get; set; }
+        internal virtual XRTableCell XrTableCell19 { get; set; }
+        internal virtual XRTableCell XrTableCell20 { get; set; }
+        internal virtual XRTableCell XrTableCell21 { get; set; }
+        internal virtual XRTableCell XrTableCell24 { get; set; }
+        internal virtual XRTableRow XrTableRow5 { get; set; }
+        internal virtual XRTableCell XrTableCell25 { get; set; }
+        internal virtual XRTableCell XrTableCell26 { get; set; }
+        internal virtual XRTableCell XrTableCell27 { get; set; }
+        internal virtual XRTableCell XrTableCell30 { get; set; }
+        internal virtual XRTableRow XrTableRow6 { get; set; }
+        internal virtual XRTableCell XrTableCell31 { get; set; }
+        internal virtual XRTableCell XrTableCell32 { get; set; }
+        internal virtual XRTableCell XrTableCell33 { get; set; }
+        internal virtual XRTableCell XrTableCell36 { get; set; }
+        internal virtual XRTableRow XrTableRow7 { get; set; }
+        internal virtual XRTableCell XrTableCell37 { get; set; }
+        internal virtual XRTableCell XrTableCell38 { get; set; }
+        internal virtual XRTableCell XrTableCell39 { get; set; }
+        internal virtual XRTableCell XrTableCell42 { get; set; }
+        internal virtual XRTableRow XrTableRow8 { get; set; }
+        internal virtual XRTableCell XrTableCell43 { get; set; }
+        internal virtual XRTableCell XrTableCell44 { get; set; }
+        internal virtual XRTableCell XrTableCell45 { get; set; }
+        internal virtual XRTableCell XrTableCell48 { get; set; }
+        internal virtual XRTableRow XrTableRow9 { get; set; }
+        internal virtual XRTableCell XrTableCell49 { get; set; }
+        internal virtual XRTableCell XrTableCell50 { get; set; }
+        internal virtual XRTableCell XrTableCell51 { get; set; }
+        internal virtual XRTableCell XrTableCell54 { get; set; }
+        internal virtual XRTableRow XrTableRow10 { get; set; }
+        internal virtual XRTableCell XrTableCell55 { get; set; }
+        internal virtual XRTableCell XrTableCell56 { get; set; }
+        internal virtual XRTableCell XrTableCell57 { get; set; }
+        internal virtual XRTableCell XrTableCell60 { get; set; }
+        internal virtual XRTableRow XrTableRow11 { get; set; }
+        internal virtual XRTableCell XrTableCell61 { get; set; }
+        internal virtual XRTableCell XrTableCell62 { get; set; }
+        internal virtual XRTableCell XrTableCell63 { get; set; }
+        internal virtual XRTableCell XrTableCell66 { get; set; }
+        internal virtual XRTableRow XrTableRow12 { get; set; }
+        internal virtual XRTableCell XrTableCell67 { get; set; }
+        internal virtual XRTableCell XrTableCell68 { get; set; }
+        internal virtual XRTableCell XrTableCell69 { get; set; }
+        internal virtual XRTableCell XrTableCell72 { get; set; }
+        internal virtual XRTableRow XrTableRow13 { get; set; }
+        internal virtual XRTableCell XrTableCell73 { get; set; }
+        internal virtual XRTableCell XrTableCell74 { get; set; }
+        internal virtual XRTableRow XrTableRow21 { get; set; }
+        internal virtual XRTableCell XrTableCell121 { get; set; }
+        internal virtual XRTableCell XrTableCell122 { get; set; }
+        internal virtual XRTableCell XrTableCell123 { get; set; }
+        internal virtual XRTableCell XrTableCell126 { get; set; }
+        internal virtual XRTableRow XrTableRow22 { get; set; }
+        internal virtual XRTableCell XrTableCell127 { get; set; }
+        internal virtual XRTableCell XrTableCell128 { get; set; }
+        internal virtual XRTableCell XrTableCell129 { get; set; }
+        internal virtual XRTableCell XrTableCell132 { get; set; }
+        internal virtual XRLabel XrLblDateTimeStamp { get; set; }
+        internal virtual XRLabel XrLblProgramName { get; set; }
+        internal virtual XRLabel XrLblSoftwareVersion { get; set; }
+
+        private void InitializeComponent()
+        {
+            XRLabel L(string text, float x, float y, float w) => new XRLabel { Text = text, BoundsF = new RectangleF(x, y, w, 20) };
+            XRTableCell C(string text = "", float weight = 1f) => new XRTableCell { Text = text, Weight = weight };
+            XRTableRow R(params XRTableCell[] cells) { var r = new XRTableRow(); r.Cells.AddRange(cells); return r; }
+            TopMargin = new TopMarginBand { HeightF = 50 };
+            ReportHeader = new ReportHeaderBand { HeightF = 70 };
+            ReportHeader.Controls.AddRange(new XRControl[] { XrLabel1 = L("Data sheet - winter, with bypass", 130, 20, 520) });
+            Detail = new DetailBand { HeightF = 760 };
+            Detail.Controls.AddRange(new XRControl[] {
+                XrLabel7 = L("Type", 0, 0, 200), XrLblExchanger_Type = L("", 200, 0, 200),
+                XrLabel8 = L("Quantity", 0, 20, 200), XrLblExchanger_Quantity = L("", 200, 20, 200),
+                XrLabel9 = L("Quantity and sizes", 0, 40, 200), XrLblExchanger_QuantityAndSizes = L("", 200, 40, 200),
+                XrLabel10 = L("Exchanger width [mm]", 0, 60, 200), XrLblExchanger_Width = L("", 200, 60, 200),
+                XrLabel11 = L("Length [mm]", 0, 80, 200), XrLblExchanger_Length = L("", 200, 80, 200),
+                XrLabel12 = L("Height [mm]", 0, 100, 200), XrLblExchanger_Height = L("", 200, 100, 200),
+                XrLabel13 = L("Opening height [mm]", 0, 120, 200), XrLblExchanger_OpeningHeight = L("", 200, 120, 200),
+                XrLabel14 = L("Bypass width [mm]", 0, 140, 200), XrLblExchanger_Bypass_With = L("", 200, 140, 200),
+                XrLabel18 = L("Total width [mm]", 0, 160, 200), XrLblExchanger_Total_With = L("", 200, 160, 200),
+                XrLabel20 = L("Barometric pressure [Pa]", 0, 180, 200), XrLblBarometricPressure = L("", 200, 180, 200),
+                XrLabel22 = L("EN 308 capacity [kW]", 0, 200, 200), XrLblNorm308_Capacity = L("", 200, 200, 200),
+                XrLabel23 = L("EN 308 efficiency [%]", 0, 220, 200), XrLblNorm308_Efficiency = L("", 200, 220, 200),
+                XrLabel24 = L("Total weight [kg]", 0, 240, 200), XrLblTotalWeight = L("", 200, 240, 200),
+                XrLabel25 = L("Total price [€]", 0, 260, 200), XrLblTotalPrice = L("", 200, 260, 200),
+                XrPictureBox2 = new XRPictureBox { BoundsF = new RectangleF(420, 0, 230, 90) },
+                XrPictureBox3 = new XRPictureBox { BoundsF = new RectangleF(420, 100, 230, 90) },
+                XrPictureBox4 = new XRPictureBox { BoundsF = new RectangleF(420, 200, 230, 90) },
+                XrTable1 = new XRTable { BoundsF = new RectangleF(0, 300, 650, 140) },
+                XrTable2 = new XRTable { BoundsF = new RectangleF(0, 450, 650, 300) } });
+            XrTable1.Rows.AddRange(new[] {
+                XrTableRow1 = R(XrTableCell1 = C("Inlet", 2.5f), XrTableCell2 = C(), XrTableCell3 = C("Supply air"), XrTableCell6 = C("Exhaust air")),
+                XrTableRow2 = R(XrTableCell7 = C("Air flow", 2.5f), XrTableCell8 = C("m³/h"), XrTableCell9 = C(), XrTableCell12 = C()),
+                XrTableRow3 = R(XrTableCell13 = C("Actual air flow", 2.5f), XrTableCell14 = C("m³/h"), XrTableCell15 = C(), XrTableCell18 = C()),
+                XrTableRow4 = R(XrTableCell19 = C("Temperature", 2.5f), XrTableCell20 = C("°C"), XrTableCell21 = C(), XrTableCell24 = C()),
+                XrTableRow5 = R(XrTableCell25 = C("Water content", 2.5f), XrTableCell26 = C("g/kg"), XrTableCell27 = C(), XrTableCell30 = C()),
+                XrTableRow6 = R(XrTableCell31 = C("Relative humidity", 2.5f), XrTableCell32 = C("%"), XrTableCell33 = C(), XrTableCell36 = C()),
+                XrTableRow7 = R(XrTableCell37 = C("Enthalpy", 2.5f), XrTableCell38 = C("kJ/kg"), XrTableCell39 = C(), XrTableCell42 = C()) });
+            XrTable2.Rows.AddRange(new[] {
+                XrTableRow8 = R(XrTableCell43 = C("Outlet", 2.5f), XrTableCell44 = C(), XrTableCell45 = C("Supply air"), XrTableCell48 = C("Exhaust air")),
+                XrTableRow9 = R(XrTableCell49 = C("Actual air flow", 2.5f), XrTableCell50 = C("m³/h"), XrTableCell51 = C(), XrTableCell54 = C()),
+                XrTableRow10 = R(XrTableCell55 = C("Actual air mass flow", 2.5f), XrTableCell56 = C("kg/h"), XrTableCell57 = C(), XrTableCell60 = C()),
+                XrTableRow11 = R(XrTableCell61 = C("Temperature", 2.5f), XrTableCell62 = C("°C"), XrTableCell63 = C(), XrTableCell66 = C()),
+                XrTableRow12 = R(XrTableCell67 = C("Water content", 2.5f), XrTableCell68 = C("g/kg"), XrTableCell69 = C(), XrTableCell72 = C()),
+                XrTableRow13 = R(XrTableCell73 = C("Relative humidity", 2.5f), XrTableCell74 = C("%"), XrTableCell75 = C(), XrTableCell78 = C()),
+                XrTableRow14 = R(XrTableCell79 = C("Enthalpy", 2.5f), XrTableCell80 = C("kJ/kg"), XrTableCell81 = C(), XrTableCell84 = C()),
+                XrTableRow15 = R(XrTableCell85 = C("Air velocity", 2.5f), XrTableCell86 = C("m/s"), XrTableCell87 = C(), XrTableCell90 = C()),
+                XrTableRow16 = R(XrTableCell91 = C("Efficiency dry", 2.5f), XrTableCell92 = C("%"), XrTableCell93 = C(), XrTableCell96 = C()),
+                XrTableRow17 = R(XrTableCell97 = C("Efficiency wet", 2.5f), XrTableCell98 = C("%"), XrTableCell99 = C(), XrTableCell102 = C()),
+                XrTableRow18 = R(XrTableCell103 = C("Heat recovery dry", 2.5f), XrTableCell104 = C("kW"), XrTableCell105 = C(), XrTableCell108 = C()),
+                XrTableRow19 = R(XrTableCell109 = C("Heat recovery wet", 2.5f), XrTableCell110 = C("kW"), XrTableCell111 = C(), XrTableCell114 = C()),
+                XrTableRow20 = R(XrTableCell115 = C("Condensate", 2.5f), XrTableCell116 = C("kg/h"), XrTableCell117 = C(), XrTableCell120 = C()),
+                XrTableRow21 = R(XrTableCell121 = C("Pressure drop", 2.5f), XrTableCell122 = C("Pa"), XrTableCell123 = C(), XrTableCell126 = C()),
+                XrTableRow22 = R(XrTableCell127 = C("Pressure drop standard condition", 2.5f), XrTableCell128 = C("Pa"), XrTableCell129 = C(), XrTableCell132 = C()) });
+            PageFooter = new PageFooterBand { HeightF = 30 };
+            PageFooter.Controls.AddRange(new XRControl[] { XrLblDateTimeStamp = L("", 0, 5, 200), XrLblProgramName = L("", 200, 5, 250), XrLblSoftwareVersion = L("", 450, 5, 200) });
+            BottomMargin = new BottomMarginBand { HeightF = 50 };
+            Bands.AddRange(new Band[] { TopMargin, ReportHeader, Detail, PageFooter, BottomMargin });
+            BeforePrint += rptDataSheet_TS_winter_BP_BeforePrint;
+        }
+
+        private void rptDataSheet_TS_winter_BP_BeforePrint(object sender, System.Drawing.Printing.PrintEventArgs e)
+        {
+            XrLblExchanger_Type.Text = exchanger.Exchanger_Type;
+            XrLblExchanger_Quantity.Text = exchanger.Exchanger_Quantity.ToString();
+            XrLblExchanger_QuantityAndSizes.Text = exchanger.Exchanger_QuantityAndSizes;
+            XrLblExchanger_Width.Text = exchanger.Exchanger_Width.ToString();
+            XrLblExchanger_Length.Text = exchanger.Exchanger_Length.ToString();
+            XrLblExchanger_Height.Text = exchanger.Exchanger_Height.ToString();
+            XrLblExchanger_OpeningHeight.Text = exchanger.Exchanger_OpeningHeight.ToString();
+            XrLblExchanger_Bypass_With.Text = exchanger.Bypass_Width.ToString();
+            XrLblExchanger_Total_With.Text = exchanger.AvailableWidth.ToString();
+            XrLblBarometricPressure.Text = exchanger.BarometricPressure.ToString();
+            XrLblNorm308_Capacity.Text = exchanger.Norm308_Capacity.ToString();
+            XrLblNorm308_Efficiency.Text = exchanger.Norm308_Efficiency.ToString();
+            XrLblTotalWeight.Text = exchanger.TotalWeight.ToString();
+            XrLblTotalPrice.Text = exchanger.TotalPrice.ToString();
+            XrTableCell9.Text = exchanger.oWT_Airflow.ToString(); XrTableCell12.Text = exchanger.oWA_Airflow.ToString();
+            XrTableCell15.Text = exchanger.oWT_Actualairflow.ToString(); XrTableCell18.Text = exchanger.oWA_Actualairflow.ToString();
+            XrTableCell21.Text = exchanger.oWT_Temp.ToString(); XrTableCell24.Text = exchanger.oWA_Temp.ToString();
+            XrTableCell27.Text = exchanger.oWT_Watercontent.ToString(); XrTableCell30.Text = exchanger.oWA_Watercontent.ToString();
+            XrTableCell33.Text = exchanger.oWT_RH.ToString(); XrTableCell36.Text = exchanger.oWA_RH.ToString();
+            XrTableCell39.Text = exchanger.oWT_Enthalpy.ToString(); XrTableCell42.Text = exchanger.oWA_Enthalpy.ToString();
+            XrTableCell51.Text = exchanger.o2WT_Actualairflow.ToString(); XrTableCell54.Text = exchanger.o2WA_Actualairflow.ToString();
+            XrTableCell57.Text = exchanger.o2WT_ActualairMassflow.ToString(); XrTableCell60.Text = exchanger.o2WA_ActualairMassflow.ToString();
+            XrTableCell63.Text = exchanger.o2WT_Temp.ToString(); XrTableCell66.Text = exchanger.o2WA_Temp.ToString();
+            XrTableCell69.Text = exchanger.o2WT_Watercontent.ToString(); XrTableCell72.Text = exchanger.o2WA_Watercontent.ToString();
+            XrTableCell75.Text = exchanger.o2WT_RH.ToString(); XrTableCell78.Text = exchanger.o2WA_RH.ToString();
+            XrTableCell81.Text = exchanger.o2WT_Enthalpy.ToString(); XrTableCell84.Text = exchanger.o2WA_Enthalpy.ToString();
+            XrTableCell87.Text = exchanger.o2WT_Airvelocity.ToString(); XrTableCell90.Text = exchanger.o2WA_Airvelocity.ToString();
+            XrTableCell93.Text = exchanger.o2WT_Efficiencydry.ToString();
+            XrTableCell99.Text = exchanger.o2WT_Efficiencywet.ToString();
+            XrTableCell105.Text = exchanger.o2WT_Heatrecodry.ToString(); XrTableCell108.Text = exchanger.o2WA_Heatrecodry.ToString();
+            XrTableCell111.Text = exchanger.o2WT_Heatrecowet.ToString(); XrTableCell114.Text = exchanger.o2WA_Heatrecowet.ToString();
+            XrTableCell120.Text = exchanger.o2WA_Condens.ToString();
+            XrTableCell123.Text = exchanger.o2WT_Pressdrop.ToString(); XrTableCell126.Text = exchanger.o2WA_Pressdrop.ToString();
+            XrTableCell129.Text = exchanger.o2WT_PressdropStandardCondition.ToString(); XrTableCell132.Text = exchanger.o2WA_PressdropStandardCondition.ToString();
+            XrLblDateTimeStamp.Text = System.DateTime.Now.ToString(); XrLblProgramName.Text = System.Windows.Forms.Application.ProductName; XrLblSoftwareVersion.Text = System.Windows.Forms.Application.ProductVersion;
         }
     }
 }

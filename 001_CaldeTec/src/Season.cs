@@ -1,0 +1,18 @@
+namespace CaldeTec
+{
+    public enum Season
+    {
+        Winter,
+        Summer,
+        WinterSummer,
+        Both
+    }
+
+    public enum CalculationType
+    {
+        NORMAL,
+        EN308,
+        STANDARD,
+        PROPOSAL
+    }
+}

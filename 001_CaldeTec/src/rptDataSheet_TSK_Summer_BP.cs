@@ -1013,12 +1013,12 @@ namespace CaldeTec
             XrLabel8 = L("Opening height [mm]", 0, 120, 200), XrLblExchanger_OpeningHeight = L("", 200, 120, 200),
             XrLabel9 = L("Bypass width [mm]", 0, 140, 200), XrLblExchanger_Bypass_With = L("", 200, 140, 200),
             XrLabel10 = L("Total width [mm]", 0, 160, 200), XrLblExchanger_Total_With = L("", 200, 160, 200),
-            XrLabel11 = L("Barometric pressure [Pa]", 0, 180, 200), XrLblBarometricPressure = L("", 200, 180, 200),
+            XrLabel11 = L("Barometric pressure [hPa]", 0, 180, 200), XrLblBarometricPressure = L("", 200, 180, 200),
             XrLabel12 = L("Total weight [kg]", 0, 200, 200), XrLblTotalWeight = L("", 200, 200, 200),
             XrLabel13 = L("Total price [€]", 0, 220, 200), XrLblTotalPrice = L("", 200, 220, 200),
-            XrPictureBox2 = new XRPictureBox { BoundsF = new RectangleF(420, 0, 230, 90) },
-            XrPictureBox3 = new XRPictureBox { BoundsF = new RectangleF(420, 100, 230, 90) },
-            XrPictureBox4 = new XRPictureBox { BoundsF = new RectangleF(420, 200, 230, 90) },
+            XrPictureBox2 = new XRPictureBox { BoundsF = new RectangleF(420, 0, 230, 80) },
+            XrPictureBox3 = new XRPictureBox { BoundsF = new RectangleF(420, 85, 230, 80) },
+            XrPictureBox4 = new XRPictureBox { BoundsF = new RectangleF(420, 170, 230, 80) },
             XrTable1 = new XRTable { BoundsF = new RectangleF(0, 260, 650, 140) },
             XrTable2 = new XRTable { BoundsF = new RectangleF(0, 410, 650, 300) } });
           XrTable1.Rows.AddRange(new[] {

@@ -1223,14 +1223,14 @@ namespace CaldeTec
                 XrLabel11 = L("Length [mm]", 0, 80, 200), XrLblExchanger_Length = L("", 200, 80, 200),
                 XrLabel12 = L("Height [mm]", 0, 100, 200), XrLblExchanger_Height = L("", 200, 100, 200),
                 XrLabel13 = L("Opening height [mm]", 0, 120, 200), XrLblExchanger_OpeningHeight = L("", 200, 120, 200),
-                XrLabel14 = L("Barometric pressure [Pa]", 0, 140, 200), XrLblBarometricPressure = L("", 200, 140, 200),
+                XrLabel14 = L("Barometric pressure [hPa]", 0, 140, 200), XrLblBarometricPressure = L("", 200, 140, 200),
                 XrLabel15 = L("EN 308 capacity [kW]", 0, 160, 200), XrLblNorm308_Capacity = L("", 200, 160, 200),
                 XrLabel16 = L("EN 308 efficiency [%]", 0, 180, 200), XrLblNorm308_Efficiency = L("", 200, 180, 200),
                 XrLabel17 = L("Total weight [kg]", 0, 200, 200), XrLblTotalWeight = L("", 200, 200, 200),
                 XrLabel18 = L("Total price [€]", 0, 220, 200), XrLblTotalPrice = L("", 200, 220, 200),
-                XrPictureBox2 = new XRPictureBox { BoundsF = new RectangleF(420, 0, 230, 90) },
-                XrPictureBox3 = new XRPictureBox { BoundsF = new RectangleF(420, 100, 230, 90) },
-                XrPictureBox4 = new XRPictureBox { BoundsF = new RectangleF(420, 200, 230, 90) },
+                XrPictureBox2 = new XRPictureBox { BoundsF = new RectangleF(420, 0, 230, 80) },
+                XrPictureBox3 = new XRPictureBox { BoundsF = new RectangleF(420, 85, 230, 80) },
+                XrPictureBox4 = new XRPictureBox { BoundsF = new RectangleF(420, 170, 230, 80) },
                 XrTable1 = new XRTable { BoundsF = new RectangleF(0, 260, 650, 160) },
                 XrTable2 = new XRTable { BoundsF = new RectangleF(0, 430, 650, 300) } });
             XrTable1.Rows.AddRange(new[] {

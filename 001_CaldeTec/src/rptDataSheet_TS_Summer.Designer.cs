@@ -194,7 +194,7 @@ namespace CaldeTec
                 XrLabel6 = L("Length [mm]", 0, 80, 200), XrLblExchanger_Length = L("", 200, 80, 200),
                 XrLabel7 = L("Height [mm]", 0, 100, 200), XrLblExchanger_Height = L("", 200, 100, 200),
                 XrLabel8 = L("Opening height [mm]", 0, 120, 200), XrLblExchanger_OpeningHeight = L("", 200, 120, 200),
-                XrLabel9 = L("Barometric pressure [Pa]", 0, 140, 200), XrLblBarometricPressure = L("", 200, 140, 200),
+                XrLabel9 = L("Barometric pressure [hPa]", 0, 140, 200), XrLblBarometricPressure = L("", 200, 140, 200),
                 XrLabel10 = L("Total weight [kg]", 0, 160, 200), XrLblTotalWeight = L("", 200, 160, 200),
                 XrLabel11 = L("Total price [€]", 0, 180, 200), XrLblTotalPrice = L("", 200, 180, 200),
                 XrPictureBox3 = new XRPictureBox { BoundsF = new RectangleF(420, 0, 230, 90) },

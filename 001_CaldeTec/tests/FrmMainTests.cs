@@ -1,4 +1,5 @@
 using System;
+using System.Data;
 using System.IO;
 using System.Linq;
 using System.Threading;
@@ -164,6 +165,24 @@ namespace CaldeTec.Tests
             Call(f, "frmMAIN_FormClosing", null, new FormClosingEventArgs(CloseReason.UserClosing, false));
             Assert.Null(Get<object>(f, "oInterface"));
             Assert.Equal(10, engine.Calculate(""));
+        }
+
+        [Fact]
+        public void TheProgramSettingsDialogSavesWhatTheProgramReadsBack()
+        {
+            string file = modCommon.ProgramSettingsFile, saved = File.ReadAllText(file);
+            try
+            {
+                var dlg = new frmProgramSettings();
+                dlg.Settings.Rows.Cast<DataRow>().First(r => (string)r[0] == "iWT_Temp")[1] = "-15";
+                dlg.btnSave_Click(null, EventArgs.Empty);
+                Assert.Equal(-15, modCommon.ProgramSettingsDictionaryToDataClass().iWT_Temp);
+            }
+            finally
+            {
+                File.WriteAllText(file, saved);
+                modCommon.FillProgramSettingsDictionary();
+            }
         }
     }
 }

@@ -41,6 +41,12 @@ namespace CaldeTec.Tests
         [InlineData(typeof(rptDataSheet_TS_Summer_BP), "^o2?Z[TA]_|^Bypass_Width|^AvailableWidth")]
         [InlineData(typeof(rptDataSheet_TS_WinterSummer), "^o2?[WZ][TA]_|^Norm308_")]
         [InlineData(typeof(rptDataSheet_TS_WinterSummer_BP), "^o2?[WZ][TA]_|^Norm308_|^Bypass_Width|^AvailableWidth")]
+        [InlineData(typeof(rptDataSheet_TSK_winter), "^o2?W[TA]_|^Norm308_")]
+        [InlineData(typeof(rptDataSheet_TSK_winter_BP), "^o2?W[TA]_|^Norm308_|^Bypass_Width|^AvailableWidth")]
+        [InlineData(typeof(rptDataSheet_TSK_Summer), "^o2?Z[TA]_")]
+        [InlineData(typeof(rptDataSheet_TSK_Summer_BP), "^o2?Z[TA]_|^Bypass_Width|^AvailableWidth")]
+        [InlineData(typeof(rptDataSheet_TSK_WinterSummer), "^o2?[WZ][TA]_|^Norm308_")]
+        [InlineData(typeof(rptDataSheet_TSK_WinterSummer_BP), "^o2?[WZ][TA]_|^Norm308_|^Bypass_Width|^AvailableWidth")]
         public void AReportShowsTheExchangerValuesOfItsKind(Type kind, string seasonMembers)
         {
             var x = Exchanger();
@@ -49,6 +55,9 @@ namespace CaldeTec.Tests
             var texts = Preview(new ReportPrintTool(report)).OfType<Label>().Select(l => l.Text).ToList();
             foreach (var p in typeof(Data_Exchanger).GetProperties().Where(p => Regex.IsMatch(p.Name, seasonMembers + "|^Exchanger_|^BarometricPressure|^Total")))
                 Assert.True(texts.Contains(p.GetValue(x).ToString()), p.Name + " not shown");
+            foreach (var p in typeof(Data_Exchanger).GetProperties().Where(p => Regex.IsMatch(p.Name, "^o2?[WZ][TA]_") && !Regex.IsMatch(p.Name, seasonMembers)))
+                Assert.False(texts.Contains(p.GetValue(x).ToString()), p.Name + " shown");
+            Assert.Contains(DateTime.Now.ToShortDateString(), string.Join(" ", texts));
         }
 
         [Fact]

@@ -9,6 +9,18 @@ namespace CaldeTec
 {
 	public partial class frmMAIN : Form
 	{
+		/// <summary>
+		/// The engine writes '.' as decimal sign; a result takes this culture's sign before it is
+		/// parsed or shown.
+		/// </summary>
+		private static string DecimalSign
+		{
+			get
+			{
+				return My.MyProject.Application.Culture.NumberFormat.NumberDecimalSeparator;
+			}
+		}
+
 		private void ShowResult_Norm308()
 		{
 			//default
@@ -42,13 +54,13 @@ namespace CaldeTec
 				indexStart = Strings.InStr(Strings.LCase(sResult), "o_etafzl1", Microsoft.VisualBasic.CompareMethod.Binary);
 				indexEnd = Strings.InStr(indexStart + 1, sResult, ";", Microsoft.VisualBasic.CompareMethod.Binary);
 				var arrValues = Strings.Split(Strings.Mid(sResult, indexStart, indexEnd - indexStart), "=");
-				txtNorm308_Efficiency.Text = Strings.Replace(arrValues[1], ".", ",", 1, -1, Microsoft.VisualBasic.CompareMethod.Binary);
+				txtNorm308_Efficiency.Text = Strings.Replace(arrValues[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary);
 
 				//o_Ptot_zl1= 50.929;     vermogen
 				indexStart = Strings.InStr(Strings.LCase(sResult), "o_ptotzl1", Microsoft.VisualBasic.CompareMethod.Binary);
 				indexEnd = Strings.InStr(indexStart + 1, sResult, ";", CompareMethod.Binary);
 				arrValues = Strings.Split(Strings.Mid(sResult, indexStart, indexEnd - indexStart), "=");
-				txtNorm308_Capacity.Text = Conversions.ToString(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", ",", 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * this.WisselaarFactor);
+				txtNorm308_Capacity.Text = Conversions.ToString(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * this.WisselaarFactor);
 
 			}
 		}
@@ -94,7 +106,7 @@ namespace CaldeTec
 					var arrValues2 = Strings.Split(Strings.Mid(sResult, indexStart, indexEnd - indexStart), "=");
 
 					//o2WT Pressdrop on standard condition = o_dpat_zl1 + o_velo_zl1 * extra loss splitter
-					this.txto2WT_PressdropStandardCondition.Text = Conversions.ToString(System.Math.Round(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", ",", 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) + Conversions.ToDouble(Strings.Replace(arrValues2[1], ".", ",", 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * Conversions.ToDouble(My.MySettingsProperty.Settings.WisselaarCombi_ExtraWeerstand), 0));
+					this.txto2WT_PressdropStandardCondition.Text = Conversions.ToString(System.Math.Round(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) + Conversions.ToDouble(Strings.Replace(arrValues2[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * Conversions.ToDouble(My.MySettingsProperty.Settings.WisselaarCombi_ExtraWeerstand), 0));
 
 					//o_dpat_al1;     hr_pressure drop lp-side
 					indexStart = Strings.InStr(Strings.LCase(sResult), "o_dpatal1", Microsoft.VisualBasic.CompareMethod.Binary);
@@ -106,7 +118,7 @@ namespace CaldeTec
 					arrValues2 = Strings.Split(Strings.Mid(sResult, indexStart, indexEnd - indexStart), "=");
 
 					//o2WA Pressdrop on standard condition = o_dpat_al1 + o_velo_al1 * extra loss splitter
-					this.txto2WA_PressdropStandardCondition.Text = Conversions.ToString(System.Math.Round(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", ",", 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) + Conversions.ToDouble(Strings.Replace(arrValues2[1], ".", ",", 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * Conversions.ToDouble(My.MySettingsProperty.Settings.WisselaarCombi_ExtraWeerstand), 0));
+					this.txto2WA_PressdropStandardCondition.Text = Conversions.ToString(System.Math.Round(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) + Conversions.ToDouble(Strings.Replace(arrValues2[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * Conversions.ToDouble(My.MySettingsProperty.Settings.WisselaarCombi_ExtraWeerstand), 0));
 
 					//o_dpat_zl2;     cw_pressure drops 
 					indexStart = Strings.InStr(Strings.LCase(sResult), "o_dpatzl2", Microsoft.VisualBasic.CompareMethod.Binary);
@@ -118,7 +130,7 @@ namespace CaldeTec
 					arrValues2 = Strings.Split(Strings.Mid(sResult, indexStart, indexEnd - indexStart), "=");
 
 					//o2ZT Pressdrop on standard condition = o_dpat_zl2 + o_velo_zl2 * extra loss splitter
-					this.txto2ZT_PressdropStandardCondition.Text = Conversions.ToString(System.Math.Round(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", ",", 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) + Conversions.ToDouble(Strings.Replace(arrValues2[1], ".", ",", 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * Conversions.ToDouble(My.MySettingsProperty.Settings.WisselaarCombi_ExtraWeerstand), 0));
+					this.txto2ZT_PressdropStandardCondition.Text = Conversions.ToString(System.Math.Round(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) + Conversions.ToDouble(Strings.Replace(arrValues2[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * Conversions.ToDouble(My.MySettingsProperty.Settings.WisselaarCombi_ExtraWeerstand), 0));
 
 					//o_dpat_al2;     hr_cw_pressure drop lp-side
 					indexStart = Strings.InStr(Strings.LCase(sResult), "o_dpatal2", Microsoft.VisualBasic.CompareMethod.Binary);
@@ -130,7 +142,7 @@ namespace CaldeTec
 					arrValues2 = Strings.Split(Strings.Mid(sResult, indexStart, indexEnd - indexStart), "=");
 
 					//o2ZA Pressdrop on standard condition = o_dpat_al2 + o_velo_al2 * extra loss splitter
-					this.txto2ZA_PressdropStandardCondition.Text = Conversions.ToString(System.Math.Round(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", ",", 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) + Conversions.ToDouble(Strings.Replace(arrValues2[1], ".", ",", 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * Conversions.ToDouble(My.MySettingsProperty.Settings.WisselaarCombi_ExtraWeerstand), 0));
+					this.txto2ZA_PressdropStandardCondition.Text = Conversions.ToString(System.Math.Round(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) + Conversions.ToDouble(Strings.Replace(arrValues2[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * Conversions.ToDouble(My.MySettingsProperty.Settings.WisselaarCombi_ExtraWeerstand), 0));
 				} else {
 					int indexStart = 0;
 					int indexEnd = 0;
@@ -140,7 +152,7 @@ namespace CaldeTec
 					indexEnd = Strings.InStr(indexStart + 1, sResult, ";", Microsoft.VisualBasic.CompareMethod.Binary);
 					var arrValues = Strings.Split(Strings.Mid(sResult, indexStart, indexEnd - indexStart), "=");
 					//o2WT Pressdrop on standard condition = o_dpat_zl1
-					this.txto2WT_PressdropStandardCondition.Text = Conversions.ToString(System.Math.Round(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", ",", 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)), 0));
+					this.txto2WT_PressdropStandardCondition.Text = Conversions.ToString(System.Math.Round(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)), 0));
 
 					//o_dpat_al1;     hr_pressure drop lp-side
 					n = oInterface.GetResult(1, ref sResult);
@@ -148,7 +160,7 @@ namespace CaldeTec
 					indexEnd = Strings.InStr(indexStart + 1, sResult, ";", Microsoft.VisualBasic.CompareMethod.Binary);
 					arrValues = Strings.Split(Strings.Mid(sResult, indexStart, indexEnd - indexStart), "=");
 					//o2WA Pressdrop on standard condition = o_dpat_al1
-					this.txto2WA_PressdropStandardCondition.Text = Conversions.ToString(System.Math.Round(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", ",", 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)), 0));
+					this.txto2WA_PressdropStandardCondition.Text = Conversions.ToString(System.Math.Round(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)), 0));
 
 					//o_dpat_zl2;     cw_pressure drops 
 					n = oInterface.GetResult(1, ref sResult);
@@ -156,7 +168,7 @@ namespace CaldeTec
 					indexEnd = Strings.InStr(indexStart + 1, sResult, ";", Microsoft.VisualBasic.CompareMethod.Binary);
 					arrValues = Strings.Split(Strings.Mid(sResult, indexStart, indexEnd - indexStart), "=");
 					//o2ZT Pressdrop on standard condition = o_dpat_zl2
-					this.txto2ZT_PressdropStandardCondition.Text = Conversions.ToString(System.Math.Round(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", ",", 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)), 0));
+					this.txto2ZT_PressdropStandardCondition.Text = Conversions.ToString(System.Math.Round(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)), 0));
 
 					//o_dpat_al2;     hr_cw_pressure drop lp-side
 					n = oInterface.GetResult(1, ref sResult);
@@ -164,7 +176,7 @@ namespace CaldeTec
 					indexEnd = Strings.InStr(indexStart + 1, sResult, ";", Microsoft.VisualBasic.CompareMethod.Binary);
 					arrValues = Strings.Split(Strings.Mid(sResult, indexStart, indexEnd - indexStart), "=");
 					//o2ZA Pressdrop on standard condition = o_dpat_al2
-					this.txto2ZA_PressdropStandardCondition.Text = Conversions.ToString(System.Math.Round(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", ",", 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)), 0));
+					this.txto2ZA_PressdropStandardCondition.Text = Conversions.ToString(System.Math.Round(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)), 0));
 				}
 
 			}

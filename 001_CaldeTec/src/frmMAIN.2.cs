@@ -36,7 +36,7 @@ namespace CaldeTec
 			{
 				MessageBox.Show("The width is missing, please enter the value!");
 			}
-			else if (Conversion.Val(txtAvailableWidth.Text) == 0.0)
+			else if (Conversion.Val(txtAvailableWidth.Text) < My.MySettingsProperty.Settings.Wisselaar_MinimaleBreedte)
 			{
 				MessageBox.Show("The minimum width must be > then " + Conversions.ToString(My.MySettingsProperty.Settings.Wisselaar_MinimaleBreedte) + "!");
 			}
@@ -83,10 +83,10 @@ namespace CaldeTec
 				// Reset items before new calculation
 				ResetSomeItems();
 
-				// The button stays disabled until the end of the run. If an exception is thrown in
-				// between, the line that re-enables it is never reached.
+				// The button stays disabled until the end of the run, or until a step throws.
 				TileCalculate.Enabled = false;
 
+				try
 				{
 
 					if (!chkProposeType_TS.Checked && !chkProposeType_TSK.Checked && !chkProposeType_TST.Checked && !chkProposeType_GS.Checked && !chkProposeType_GSK.Checked)
@@ -212,6 +212,13 @@ namespace CaldeTec
 					panInputData2.Hide();
 					panInputDataSummer.Hide();
 					panInputDataWinter.Hide();
+				}
+				catch (Exception)
+				{
+					// A failed step leaves the results incomplete: the output asks for a new run.
+					IsDirty = true;
+					TileCalculate.Enabled = true;
+					throw;
 				}
 			}
 		}
@@ -399,10 +406,10 @@ namespace CaldeTec
 			}
 			catch (Exception ex)
 			{
-				// Any exception is recorded and cleared, so the user gets no message and the
-				// flyout stays open.
+				// Any exception is shown to the user, and the flyout stays open.
 				ProjectData.SetProjectError(ex);
 				Exception ex1 = ex;
+				MessageBox.Show(ex1.Message, "Data sheet", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				ProjectData.ClearProjectError();
 			}
 		}
@@ -417,7 +424,16 @@ namespace CaldeTec
 			if (blnIsLoading)
 				return;
 
-			CalculeerByPassDikte(chkBypass.CheckState != CheckState.Unchecked, Conversions.ToDouble(txtBypass_MaxAirVelocity.Text), checked((int)Math.Round(Conversions.ToDouble(txtBypass_Height.Text))));
+			// An empty or half-typed bypass field leaves the bypass as it is.
+			try
+			{
+				CalculeerByPassDikte(chkBypass.CheckState != CheckState.Unchecked, Conversions.ToDouble(txtBypass_MaxAirVelocity.Text), checked((int)Math.Round(Conversions.ToDouble(txtBypass_Height.Text))));
+			}
+			catch (Exception ex)
+			{
+				ProjectData.SetProjectError(ex);
+				ProjectData.ClearProjectError();
+			}
             IsDirty = true;
 		}
 
@@ -449,8 +465,9 @@ namespace CaldeTec
 
 		private void txtBypass_Hoogte_Leave(object sender, System.EventArgs e)
 		{
-			// Cancel puts the exchanger opening height back. OK keeps the larger bypass height.
-			if (Conversions.ToDouble(txtBypass_Height.Text) > WTWX_OpeningsHoogte)
+			// Cancel puts the exchanger opening height back. OK keeps the larger bypass height. An
+			// empty height asks nothing.
+			if (Operators.CompareString(txtBypass_Height.Text, string.Empty, false) != 0 && Conversions.ToDouble(txtBypass_Height.Text) > WTWX_OpeningsHoogte)
 			{
 				MsgBoxResult response = (MsgBoxResult)MessageBox.Show("Bypass height is greater then Exchanger height, continue?", "Attention ", MessageBoxButtons.OKCancel, MessageBoxIcon.Information);
 				if (response == MsgBoxResult.Cancel)
@@ -497,8 +514,16 @@ namespace CaldeTec
 			txtiZA_RH.Text = Conversions.ToString(_ProgramSettings.iZA_RH);
 
 			// The defaults only reset temperatures and RH. Airflows are left as they are, and the
-			// bypass is recalculated from the current velocity and height.
-			CalculeerByPassDikte(chkBypass.CheckState != CheckState.Unchecked, Conversions.ToDouble(txtBypass_MaxAirVelocity.Text), checked((int)Math.Round(Conversions.ToDouble(txtBypass_Height.Text))));
+			// bypass is recalculated from the current velocity and height where both are numbers.
+			try
+			{
+				CalculeerByPassDikte(chkBypass.CheckState != CheckState.Unchecked, Conversions.ToDouble(txtBypass_MaxAirVelocity.Text), checked((int)Math.Round(Conversions.ToDouble(txtBypass_Height.Text))));
+			}
+			catch (Exception ex)
+			{
+				ProjectData.SetProjectError(ex);
+				ProjectData.ClearProjectError();
+			}
 		}
 
 		private void btnShow_FlyPopUp_Click(System.Object sender, System.EventArgs e)

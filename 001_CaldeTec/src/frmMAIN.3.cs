@@ -236,7 +236,7 @@ public partial class frmMAIN : Form
         // This inverts the saturation formula to find the temperature at which the vapour pressure
         // becomes saturated.
         double tmp = Math.Log(vaporPressure / 610.78d);
-        result = tmp * 238.3d / (17.294d - tmp);
+        result = tmp * 238.3d / (17.2694d - tmp);
         Debug.Print(Conversions.ToString(result));
         return result;
     }
@@ -267,7 +267,7 @@ public partial class frmMAIN : Form
         Debug.Print(Conversions.ToString(mixingratio1));
 
         double tmp = Math.Log(vp / 610.78d);
-        double Dewpoint = tmp * 238.3d / (17.294d - tmp);
+        double Dewpoint = tmp * 238.3d / (17.2694d - tmp);
         Debug.Print(Conversions.ToString(Dewpoint));
     }
 

@@ -225,6 +225,7 @@ namespace CaldeTec
                     txtErr.BackColor = System.Drawing.Color.LightSalmon;
                     txtErr.Text = string.Format("{0}: {1}", iRes, braretia.Eng.Hol.HolEngine.MessageText(iRes));
                     Interaction.Beep();
+                    oInterface.ServiceEnd();
                     txtNorm308_Capacity.Text = "NC";
                     txtNorm308_Efficiency.Text = "NC";
                     return;
@@ -344,6 +345,7 @@ namespace CaldeTec
                         txtErr.Text = string.Format("{0}: {1}", iRes, braretia.Eng.Hol.HolEngine.MessageText(iRes));
                     }
                     Interaction.Beep();
+                    oInterface.ServiceEnd();
 
                     txtNorm308_Capacity.Text = "NC";
                     txtNorm308_Efficiency.Text = "NC";
@@ -388,6 +390,9 @@ namespace CaldeTec
                             var r2 = myForm.ShowDialog(this);
                             if (r2 == DialogResult.OK)
                             {
+                                // The proposal's service ends here: each pass below starts and
+                                // ends its own.
+                                oInterface.ServiceEnd();
                                 bool foundWisselaar = false;
                                 // Each WisselaarTypen entry is
                                 // "type;length;height;openingHeight;maxWidth;factor". The type

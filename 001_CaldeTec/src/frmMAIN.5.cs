@@ -201,7 +201,7 @@ namespace CaldeTec
                                                     // times WisselaarFactor plus the exchanger width
                                                     // times a configured extra weight, rounded to whole
                                                     // units; e.g. 120 * 2 + 3 * 15 = 285.
-                                                    SetData(oNewTable, GetNote(kvp[0]), Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(kvp[1], ".", ",", 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * WisselaarFactor + Conversions.ToInteger(this.txtExchanger_Width.Text) * My.MySettingsProperty.Settings.WisselaarCombi_ExtraGewicht, 0)), iColumnIndex);
+                                                    SetData(oNewTable, GetNote(kvp[0]), Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(kvp[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * WisselaarFactor + Conversions.ToInteger(this.txtExchanger_Width.Text) * My.MySettingsProperty.Settings.WisselaarCombi_ExtraGewicht, 0)), iColumnIndex);
                                                     break;
 
                                                 default:
@@ -219,10 +219,9 @@ namespace CaldeTec
                                                     if (iColumnIndex == 1)
                                                         oNewTable.Rows.Add(new object[] { GetNote(kvp[0]) });
                                                     // The combined model shows flows scaled by
-                                                    // WisselaarFactor; the dot is swapped for a comma
-                                                    // before parsing, so the conversion relies on a
-                                                    // culture that uses a comma as decimal separator.
-                                                    SetData(oNewTable, GetNote(kvp[0]), Conversions.ToString(Conversions.ToDouble(Strings.Replace(kvp[1], ".", ",", 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * WisselaarFactor), iColumnIndex);
+                                                    // WisselaarFactor; the dot is swapped for the
+                                                    // culture's decimal sign before parsing.
+                                                    SetData(oNewTable, GetNote(kvp[0]), Conversions.ToString(Conversions.ToDouble(Strings.Replace(kvp[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * WisselaarFactor), iColumnIndex);
                                                     break;
 
                                                 default:
@@ -239,7 +238,7 @@ namespace CaldeTec
                                                 case Data_ProgramSettings.WisselaarModel.TSK:
                                                     if (iColumnIndex == 1)
                                                         oNewTable.Rows.Add(new object[] { GetNote(kvp[0]) });
-                                                    SetData(oNewTable, GetNote(kvp[0]), Conversions.ToString(Conversions.ToDouble(Strings.Replace(kvp[1], ".", ",", 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * WisselaarFactor), iColumnIndex);
+                                                    SetData(oNewTable, GetNote(kvp[0]), Conversions.ToString(Conversions.ToDouble(Strings.Replace(kvp[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * WisselaarFactor), iColumnIndex);
                                                     break;
 
                                                 default:
@@ -304,7 +303,7 @@ namespace CaldeTec
                                                 case Data_ProgramSettings.WisselaarModel.TSK:
                                                     if (iColumnIndex == 1)
                                                         oNewTable.Rows.Add(new object[] { GetNote(kvp[0]) });
-                                                    SetData(oNewTable, GetNote(kvp[0]), Conversions.ToString(Conversions.ToDouble(Strings.Replace(kvp[1], ".", ",", 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * WisselaarFactor), iColumnIndex);
+                                                    SetData(oNewTable, GetNote(kvp[0]), Conversions.ToString(Conversions.ToDouble(Strings.Replace(kvp[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * WisselaarFactor), iColumnIndex);
                                                     break;
 
                                                 default:
@@ -321,7 +320,7 @@ namespace CaldeTec
                                                 case Data_ProgramSettings.WisselaarModel.TSK:
                                                     if (iColumnIndex == 1)
                                                         oNewTable.Rows.Add(new object[] { GetNote(kvp[0]) });
-                                                    SetData(oNewTable, GetNote(kvp[0]), Conversions.ToString(Conversions.ToDouble(Strings.Replace(kvp[1], ".", ",", 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * WisselaarFactor), iColumnIndex);
+                                                    SetData(oNewTable, GetNote(kvp[0]), Conversions.ToString(Conversions.ToDouble(Strings.Replace(kvp[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * WisselaarFactor), iColumnIndex);
                                                     break;
 
                                                 default:

@@ -81,21 +81,21 @@ public partial class frmMAIN : System.Windows.Forms.Form
                         {
                             case "o_airflowzl1":
                                 {
-                                    txtoWT_Airflow.Text = Conversions.ToString(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)) * WisselaarFactor);
+                                    txtoWT_Airflow.Text = Conversions.ToString(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * WisselaarFactor);
                                     txtoWT_Actualairflow.Text = Conversions.ToString(Math.Round((Conversions.ToInteger(txtoWT_Airflow.Text) / (AirDensity(Conversions.ToInteger(txtBarometricPressure.Text), Conversions.ToInteger(txtiWT_Temp.Text)) - (double)(airEnthalpy) + 1)), 0));
                                     break;
                                 }
 
                             case "o_airflowal1":
                                 {
-                                    txtoWA_Airflow.Text = Conversions.ToString(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)) * WisselaarFactor);
+                                    txtoWA_Airflow.Text = Conversions.ToString(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * WisselaarFactor);
                                     txtoWA_Actualairflow.Text = Conversions.ToString(Math.Round((Conversions.ToInteger(txtoWA_Airflow.Text) * (airEnthalpy - AirDensity(Conversions.ToInteger(txtBarometricPressure.Text), Conversions.ToInteger(txtiWA_Temp.Text)) + 1)), 0));
                                     break;
                                 }
 
                             case "o_airtlazl1":
                                 {
-                                    txto2WT_Temp.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)), 2));
+                                    txto2WT_Temp.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)), 2));
                                     double airDens3 = AirDensity(Conversions.ToInteger(txtBarometricPressure.Text), Conversions.ToInteger(txto2WT_Temp.Text));
                                     txto2WT_Actualairflow.Text = Conversions.ToString(Math.Round(Conversions.ToInteger(txtiWT_AirMassflow.Text) / airDens3, 0));
                                     txto2WT_ActualairMassflow.Text = Conversions.ToString(Math.Round(Conversions.ToInteger(txto2WT_Actualairflow.Text) * airDens3, 0));
@@ -104,7 +104,7 @@ public partial class frmMAIN : System.Windows.Forms.Form
 
                             case "o_airtlaal1":
                                 {
-                                    txto2WA_Temp.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)), 2));
+                                    txto2WA_Temp.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)), 2));
                                     double airDens4 = AirDensity(Conversions.ToInteger(txtBarometricPressure.Text), Conversions.ToInteger(txto2WA_Temp.Text));
                                     txto2WA_Actualairflow.Text = Conversions.ToString(Math.Round(Conversions.ToInteger(txtiWA_AirMassflow.Text) / airDens4, 0));
                                     txto2WA_ActualairMassflow.Text = Conversions.ToString(Math.Round(Conversions.ToInteger(txto2WA_Actualairflow.Text) * airDens4, 0));
@@ -113,50 +113,50 @@ public partial class frmMAIN : System.Windows.Forms.Form
 
                             case "o_waterm1":
                                 {
-                                    txto2WA_Condens.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)) * WisselaarFactor, 2));
+                                    txto2WA_Condens.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * WisselaarFactor, 2));
                                     break;
                                 }
 
                             case "o_airrfazl1":
                                 {
-                                    txto2WT_RH.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)), 2));
+                                    txto2WT_RH.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)), 2));
                                     break;
                                 }
 
                             case "o_airrfaal1":
                                 {
-                                    txto2WA_RH.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)), 2));
+                                    txto2WA_RH.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)), 2));
                                     break;
                                 }
 
                             case "o_velozl1":
                                 {
-                                    txto2WT_Airvelocity.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)), 2));
+                                    txto2WT_Airvelocity.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)), 2));
                                     break;
                                 }
 
                             case "o_veloal1":
                                 {
-                                    txto2WA_Airvelocity.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)), 2));
+                                    txto2WA_Airvelocity.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)), 2));
                                     break;
                                 }
 
                             case "o_dpatzl1":
                                 {
-                                    txto2WT_Pressdrop.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)), 2));
+                                    txto2WT_Pressdrop.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)), 2));
                                     break;
                                 }
 
                             case "o_dpatal1":
                                 {
-                                    txto2WA_Pressdrop.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)), 2));
+                                    txto2WA_Pressdrop.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)), 2));
                                     break;
                                 }
 
                             case "o_etatzl1":
                                 {
                                     // Rendement berekening NEN306 standart
-                                    txto2WT_Efficiencydry.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)), 2));
+                                    txto2WT_Efficiencydry.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)), 2));
                                     break;
                                 }
 
@@ -167,7 +167,7 @@ public partial class frmMAIN : System.Windows.Forms.Form
 
                             case "o_etafzl1":
                                 {
-                                    txto2WT_Efficiencywet.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)), 2));
+                                    txto2WT_Efficiencywet.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)), 2));
                                     break;
                                 }
 
@@ -181,11 +181,11 @@ public partial class frmMAIN : System.Windows.Forms.Form
                                     // Heatrecovery berekening NEN8081 standart
                                     if (Conversions.ToInteger(txtiWT_Temp.Text) < (double)Conversions.ToInteger(txtiWA_Temp.Text))
                                     {
-                                        txto2WT_Heatrecodry.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)) * WisselaarFactor, 2));
+                                        txto2WT_Heatrecodry.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * WisselaarFactor, 2));
                                     }
                                     else
                                     {
-                                        txto2WT_Heatrecodry.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)) * (WisselaarFactor * -1), 2));
+                                        txto2WT_Heatrecodry.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * (WisselaarFactor * -1), 2));
                                     }
 
                                     break;
@@ -193,7 +193,7 @@ public partial class frmMAIN : System.Windows.Forms.Form
 
                             case "o_psenal1":
                                 {
-                                    txto2WA_Heatrecodry.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)) * (WisselaarFactor * -1), 2));
+                                    txto2WA_Heatrecodry.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * (WisselaarFactor * -1), 2));
                                     break;
                                 }
 
@@ -202,11 +202,11 @@ public partial class frmMAIN : System.Windows.Forms.Form
                                     // Heatrecovery berekening NEN8081 vochtig
                                     if (Conversions.ToInteger(txtiWT_Temp.Text) < (double)Conversions.ToInteger(txtiWA_Temp.Text))
                                     {
-                                        txto2WT_Heatrecowet.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)) * WisselaarFactor, 2));
+                                        txto2WT_Heatrecowet.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * WisselaarFactor, 2));
                                     }
                                     else
                                     {
-                                        txto2WT_Heatrecowet.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)) * (WisselaarFactor * -1), 2));
+                                        txto2WT_Heatrecowet.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * (WisselaarFactor * -1), 2));
                                     }
 
                                     break;
@@ -214,27 +214,27 @@ public partial class frmMAIN : System.Windows.Forms.Form
 
                             case "o_ptotal1":
                                 {
-                                    txto2WA_Heatrecowet.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)) * (WisselaarFactor * -1), 2));
+                                    txto2WA_Heatrecowet.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * (WisselaarFactor * -1), 2));
                                     break;
                                 }
 
                             case "o_airflowzl2":
                                 {
-                                    txtoZT_Airflow.Text = Conversions.ToString(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)) * WisselaarFactor);
+                                    txtoZT_Airflow.Text = Conversions.ToString(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * WisselaarFactor);
                                     txtoZT_Actualairflow.Text = Conversions.ToString(Math.Round((Conversions.ToInteger(txtoZT_Airflow.Text) * (airEnthalpy2 - AirDensity(Conversions.ToInteger(txtBarometricPressure.Text), Conversions.ToInteger(txtiZT_Temp.Text)) + 1)), 0));
                                     break;
                                 }
 
                             case "o_airflowal2":
                                 {
-                                    txtoZA_Airflow.Text = Conversions.ToString(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)) * WisselaarFactor);
+                                    txtoZA_Airflow.Text = Conversions.ToString(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * WisselaarFactor);
                                     txtoZA_Actualairflow.Text = Conversions.ToString(Math.Round((Conversions.ToInteger(txtoZA_Airflow.Text) * (airEnthalpy2 - AirDensity(Conversions.ToInteger(txtBarometricPressure.Text), Conversions.ToInteger(txtiZA_Temp.Text)) + 1)), 0));
                                     break;
                                 }
 
                             case "o_airtlazl2":
                                 {
-                                    txto2ZT_Temp.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)), 2));
+                                    txto2ZT_Temp.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)), 2));
                                     double airDens6 = AirDensity(Conversions.ToInteger(txtBarometricPressure.Text), Conversions.ToInteger(txto2ZT_Temp.Text));
                                     txto2ZT_Actualairflow.Text = Conversions.ToString(Math.Round(Conversions.ToInteger(txtiZT_AirMassflow.Text) / airDens6, 0));
                                     txto2ZT_ActualairMassflow.Text = Conversions.ToString(Math.Round(Conversions.ToInteger(txto2ZT_Actualairflow.Text) * airDens6, 0));
@@ -243,7 +243,7 @@ public partial class frmMAIN : System.Windows.Forms.Form
 
                             case "o_airtlaal2":
                                 {
-                                    txto2ZA_Temp.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)), 2));
+                                    txto2ZA_Temp.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)), 2));
                                     double airDens7 = AirDensity(Conversions.ToInteger(txtBarometricPressure.Text), Conversions.ToInteger(txto2ZA_Temp.Text));
                                     txto2ZA_Actualairflow.Text = Conversions.ToString(Math.Round(Conversions.ToInteger(txtiZA_AirMassflow.Text) / airDens7, 0));
                                     txto2ZA_ActualairMassflow.Text = Conversions.ToString(Math.Round(Conversions.ToInteger(txto2ZA_Actualairflow.Text) * airDens7, 0));
@@ -252,49 +252,49 @@ public partial class frmMAIN : System.Windows.Forms.Form
 
                             case "o_waterm2":
                                 {
-                                    txto2ZT_Condens.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)) * WisselaarFactor, 2));
+                                    txto2ZT_Condens.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * WisselaarFactor, 2));
                                     break;
                                 }
 
                             case "o_airrfazl2":
                                 {
-                                    txto2ZT_RH.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)), 2));
+                                    txto2ZT_RH.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)), 2));
                                     break;
                                 }
 
                             case "o_airrfaal2":
                                 {
-                                    txto2ZA_RH.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)), 2));
+                                    txto2ZA_RH.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)), 2));
                                     break;
                                 }
 
                             case "o_velozl2":
                                 {
-                                    txto2ZT_Airvelocity.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)), 2));
+                                    txto2ZT_Airvelocity.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)), 2));
                                     break;
                                 }
 
                             case "o_veloal2":
                                 {
-                                    txto2ZA_Airvelocity.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)), 2));
+                                    txto2ZA_Airvelocity.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)), 2));
                                     break;
                                 }
 
                             case "o_dpatzl2":
                                 {
-                                    txto2ZT_Pressdrop.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)), 2));
+                                    txto2ZT_Pressdrop.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)), 2));
                                     break;
                                 }
 
                             case "o_dpatal2":
                                 {
-                                    txto2ZA_Pressdrop.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)), 2));
+                                    txto2ZA_Pressdrop.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)), 2));
                                     break;
                                 }
 
                             case "o_etatzl2":
                                 {
-                                    txto2ZT_Efficiencydry.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)), 2));
+                                    txto2ZT_Efficiencydry.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)), 2));
                                     break;
                                 }
 
@@ -305,7 +305,7 @@ public partial class frmMAIN : System.Windows.Forms.Form
 
                             case "o_etafzl2":
                                 {
-                                    txto2ZT_Efficiencywet.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)), 2));
+                                    txto2ZT_Efficiencywet.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)), 2));
                                     break;
                                 }
 
@@ -318,11 +318,11 @@ public partial class frmMAIN : System.Windows.Forms.Form
                                 {
                                     if (Conversions.ToInteger(txtiZT_Temp.Text) < (double)Conversions.ToInteger(txtiZA_Temp.Text))
                                     {
-                                        txto2ZT_Heatrecodry.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)) * WisselaarFactor, 2));
+                                        txto2ZT_Heatrecodry.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * WisselaarFactor, 2));
                                     }
                                     else
                                     {
-                                        txto2ZT_Heatrecodry.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)) * (WisselaarFactor * -1), 2));
+                                        txto2ZT_Heatrecodry.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * (WisselaarFactor * -1), 2));
                                     }
 
                                     break;
@@ -330,7 +330,7 @@ public partial class frmMAIN : System.Windows.Forms.Form
 
                             case "o_psenal2":
                                 {
-                                    txto2ZA_Heatrecodry.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)) * (WisselaarFactor * -1), 2));
+                                    txto2ZA_Heatrecodry.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * (WisselaarFactor * -1), 2));
                                     break;
                                 }
 
@@ -338,11 +338,11 @@ public partial class frmMAIN : System.Windows.Forms.Form
                                 {
                                     if (Conversions.ToInteger(txtiZT_Temp.Text) < (double)Conversions.ToInteger(txtiZA_Temp.Text))
                                     {
-                                        txto2ZT_Heatrecowet.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)) * WisselaarFactor, 2));
+                                        txto2ZT_Heatrecowet.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * WisselaarFactor, 2));
                                     }
                                     else
                                     {
-                                        txto2ZT_Heatrecowet.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)) * (WisselaarFactor * -1), 2));
+                                        txto2ZT_Heatrecowet.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * (WisselaarFactor * -1), 2));
                                     }
 
                                     break;
@@ -350,13 +350,13 @@ public partial class frmMAIN : System.Windows.Forms.Form
 
                             case "o_ptotal2":
                                 {
-                                    txto2ZA_Heatrecowet.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)) * (WisselaarFactor * -1), 2));
+                                    txto2ZA_Heatrecowet.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * (WisselaarFactor * -1), 2));
                                     break;
                                 }
 
                             case "o_price":
                                 {
-                                    txtTotalPrice.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)) * WisselaarFactor, 2));
+                                    txtTotalPrice.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * WisselaarFactor, 2));
                                     break;
                                 }
 
@@ -367,7 +367,7 @@ public partial class frmMAIN : System.Windows.Forms.Form
                                         case Data_ProgramSettings.WisselaarModel.TSK:
                                             {
                                                 // als het een wisselaar is met watercondensatie in wisselaar wordt gewicht van de wisselaar met stalen profiel ook als de wisselaar uit trespa bestaat toegevoegd
-                                                txtTotalWeight.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)) * WisselaarFactor + Conversions.ToInteger(txtExchanger_Width.Text) * My.MySettings.Default.WisselaarCombi_ExtraGewicht, 0));
+                                                txtTotalWeight.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * WisselaarFactor + Conversions.ToInteger(txtExchanger_Width.Text) * My.MySettings.Default.WisselaarCombi_ExtraGewicht, 0));
                                                 break;
                                             }
 
@@ -376,7 +376,7 @@ public partial class frmMAIN : System.Windows.Forms.Form
                                         case Data_ProgramSettings.WisselaarModel.GS:
                                         case Data_ProgramSettings.WisselaarModel.GSK:
                                             {
-                                                txtTotalWeight.Text = Conversions.ToString(Conversions.ToDouble(Strings.Replace(parVal[1], ".", ",", 1, -1, CompareMethod.Binary)) * WisselaarFactor);
+                                                txtTotalWeight.Text = Conversions.ToString(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * WisselaarFactor);
                                                 break;
                                             }
 

@@ -283,7 +283,15 @@ namespace CaldeTec
                 if (antwoord == DialogResult.Yes)
                     txtBypass_Height.Text = Conversions.ToString(WTWX_OpeningsHoogte);
 
-                CalculeerByPassDikte(chkBypass.CheckState != CheckState.Unchecked, Conversions.ToDouble(txtBypass_MaxAirVelocity.Text), checked((int)Math.Round(Conversions.ToDouble(txtBypass_Height.Text))));
+                try
+                {
+                    CalculeerByPassDikte(chkBypass.CheckState != CheckState.Unchecked, Conversions.ToDouble(txtBypass_MaxAirVelocity.Text), checked((int)Math.Round(Conversions.ToDouble(txtBypass_Height.Text))));
+                }
+                catch (Exception ex)
+                {
+                    ProjectData.SetProjectError(ex);
+                    ProjectData.ClearProjectError();
+                }
             }
 
             IsDirty = true;
@@ -575,7 +583,15 @@ namespace CaldeTec
                 txtiZT_RH.Text = Conversions.ToString(_ProgramSettings.iZT_RH);
                 txtiZA_Temp.Text = Conversions.ToString(_ProgramSettings.iZA_Temp);
                 txtiZA_RH.Text = Conversions.ToString(_ProgramSettings.iZA_RH);
-                CalculeerByPassDikte(chkBypass.CheckState != CheckState.Unchecked, Conversions.ToDouble(txtBypass_MaxAirVelocity.Text), checked((int)Math.Round(Conversions.ToDouble(txtBypass_Height.Text))));
+                try
+                {
+                    CalculeerByPassDikte(chkBypass.CheckState != CheckState.Unchecked, Conversions.ToDouble(txtBypass_MaxAirVelocity.Text), checked((int)Math.Round(Conversions.ToDouble(txtBypass_Height.Text))));
+                }
+                catch (Exception ex)
+                {
+                    ProjectData.SetProjectError(ex);
+                    ProjectData.ClearProjectError();
+                }
             }
         }
 

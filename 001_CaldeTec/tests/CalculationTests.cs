@@ -122,7 +122,7 @@ namespace CaldeTec.Tests
         }
 
         // Answers the proposal dialog: picks the column of choice, or cancels when choice is null.
-        static void AnswerProposal(string choice, List<string> shown)
+        static void AnswerProposal(string choice, List<string> shown, List<System.Data.DataTable> tables = null)
         {
             var timer = new Timer { Interval = 50 };
             timer.Tick += (s, e) =>
@@ -132,6 +132,7 @@ namespace CaldeTec.Tests
                     return;
                 timer.Dispose();
                 shown.AddRange(dialog.Data.Columns.Cast<System.Data.DataColumn>().Select(c => c.ColumnName));
+                tables?.Add(dialog.Data);
                 if (choice != null)
                     dialog.grdProposals.CurrentCell = dialog.grdProposals[dialog.Data.Columns.IndexOf(choice), 0];
                 dialog.DialogResult = choice == null ? DialogResult.Cancel : DialogResult.OK;
@@ -152,6 +153,31 @@ namespace CaldeTec.Tests
             Assert.Equal(800d, Get<double>(f, "WTWX_OpeningsHoogte"));
             Assert.Equal("3000", f.txtoZT_Airflow.Text);
             Assert.NotEqual("NC", f.txtNorm308_Efficiency.Text);
+        }
+
+        [Fact]
+        public void UnderADotDecimalCultureTheResultsKeepTheirValues()
+        {
+            var culture = System.Threading.Thread.CurrentThread.CurrentCulture;
+            System.Threading.Thread.CurrentThread.CurrentCulture = new CultureInfo("en-US");
+            try
+            {
+                var f = Form("TSK-800", Season.Winter);
+                f.txtiWT_Airflow.Text = "3001";
+                f.chkProposeType_TSK.Checked = true;
+                var tables = new List<System.Data.DataTable>();
+                AnswerProposal("TSK-800", new List<string>(), tables);
+                Run(f, CalculationType.PROPOSAL, "TS", "");
+                var o = Engine("I_Serie=TS;I_Size=800;I_Width=1000;I_Pressure=101325;I_Active1=1;I_Active2=0;I_AirflowZL1=1500.5;I_AirflowAL1=1500.5;I_AirTleZL1=5;I_AirTleAL1=25;I_AirRfeZL1=0;I_AirRfeAL1=0");
+                Assert.Equal("3001", tables[0].Rows.Find("Airflow supply winter [m3/h]")["TSK-800"]);
+                Assert.Equal("3001", f.txtoWT_Airflow.Text);
+                Assert.Equal(Num(o["O_EtafZL1"]), double.Parse(f.txtNorm308_Efficiency.Text));
+                Assert.Equal(Num(o["O_PTotZL1"]) * 2, double.Parse(f.txtNorm308_Capacity.Text), 2);
+            }
+            finally
+            {
+                System.Threading.Thread.CurrentThread.CurrentCulture = culture;
+            }
         }
 
         [Fact]

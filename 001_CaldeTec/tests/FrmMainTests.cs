@@ -68,6 +68,20 @@ namespace CaldeTec.Tests
         }
 
         [Fact]
+        public void AnEmptyBypassFieldStopsNoEditOfTheForm()
+        {
+            var f = NewForm();
+            Answering(DialogResult.No, () => f.chkBypass.Checked = true);
+            f.txtBypass_Height.Text = "";
+            Set(f, "IsDirty", false);
+            f.txtAvailableWidth.Text = "2000";
+            Assert.True(Get<bool>(f, "IsDirty"));
+            Assert.Equal(0, Answering(DialogResult.OK, () => Handler(f, "txtBypass_Hoogte_Leave")));
+            Handler(f, "btnDefaultWaarden_Click");
+            Assert.Equal("22", f.txtiWA_Temp.Text);
+        }
+
+        [Fact]
         public void TheBypassVelocityIsKeptBetween1And20()
         {
             var f = NewForm();

@@ -2386,7 +2386,7 @@ Public Class CounterFlowWorker
                 .OAirEnaAL1 = Helper.RMe(dEDryEnthalpyW, 2)
                 .OAirEnaZL1 = Helper.RMe(dSDryEnthalpyW, 2)
 
-                .OWater1 = .OAirXgaAL1 - .OAirXgaAL2
+                .OWater1 = .OAirXgeAL1 - .OAirXgaAL1
                 ' This is true only when both humidity inputs were 0 and were replaced by the
                 ' 0.001 floor; an entered 0.001 also matches. Humidity outputs are then
                 ' zeroed, and the OAirEne fields take the outlet enthalpy values.
@@ -2430,7 +2430,7 @@ Public Class CounterFlowWorker
                 .OAirEnaZL2 = Helper.RMe(dSDryEnthalpyS, 2)
                 .OAirEneAL2 = Helper.RMe(dEEnthalpyS, 2)
                 .OAirEneZL2 = Helper.RMe(dSEnthalpyS, 2)
-                .OWater2 = .OAirXgaZL1 - .OAirXgaZL2
+                .OWater2 = .OAirXgeZL2 - .OAirXgaZL2
 
                 If dSRAirHumS = 0.001 And dERAirHumS = 0.001 Then
                     .OWaterM2 = 0

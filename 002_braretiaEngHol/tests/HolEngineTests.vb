@@ -82,6 +82,9 @@ Public Class HolEngineTests
         Dim dBypVelo As Double = R(1500 / 3600 / (0.2 * 0.6), 2)
         Assert.Equal(dBypVelo, Num(oRes, "O_BypVelZL1"))
         Assert.Equal(R(1.5 * dBypVelo + 0.6 * dBypVelo ^ 2, 0), Num(oRes, "O_BypDpaZL1"))
+        ' Water taken out of the stream that condenses, inlet less outlet: winter exhaust, summer supply.
+        Assert.Equal(Num(oRes, "O_AirXgeAL1") - Num(oRes, "O_AirXgaAL1"), Num(oRes, "O_Water1"), 3)
+        Assert.Equal(Num(oRes, "O_AirXgeZL2") - Num(oRes, "O_AirXgaZL2"), Num(oRes, "O_Water2"), 3)
         ' Two packets of 500 mm: (7 + 5 × 4) × 2; price 350 + 900 per metre.
         Assert.Equal(54, Num(oRes, "O_Weight"))
         Assert.Equal(1250, Num(oRes, "O_Price"))

@@ -4,6 +4,7 @@ namespace CaldeTec
     using System.Runtime.CompilerServices;
     using DevExpress.XtraReports.UI;
     using System.Drawing;
+    using static CaldeTec.ReportLayout;
 
     public partial class rptDataSheet_TSK_Summer : XtraReport
     {
@@ -520,9 +521,6 @@ namespace CaldeTec
 
         private void InitializeComponent()
         {
-            XRLabel L(string text, float x, float y, float w) => new XRLabel { Text = text, BoundsF = new RectangleF(x, y, w, 20) };
-            XRTableCell C(string text = "", float weight = 1f) => new XRTableCell { Text = text, Weight = weight };
-            XRTableRow R(params XRTableCell[] cells) { var r = new XRTableRow(); r.Cells.AddRange(cells); return r; }
             TopMargin = new TopMarginBand { HeightF = 50 };
             ReportHeader = new ReportHeaderBand { HeightF = 70 };
             ReportHeader.Controls.AddRange(new XRControl[] { XrLabel1 = L("Data sheet TSK - summer", 130, 20, 520) });

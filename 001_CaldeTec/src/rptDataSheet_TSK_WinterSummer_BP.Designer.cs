@@ -2,6 +2,7 @@ using DevExpress.XtraReports.UI;
 using System.Drawing;
 using DevExpress.XtraPrinting;
 using System.Runtime.CompilerServices;
+using static CaldeTec.ReportLayout;
 
 namespace CaldeTec
 {
@@ -760,9 +761,6 @@ namespace CaldeTec
 
         private void InitializeComponent()
         {
-            XRLabel L(string text, float x, float y, float w) => new XRLabel { Text = text, BoundsF = new RectangleF(x, y, w, 20) };
-            XRTableCell C(string text = "", float weight = 1f) => new XRTableCell { Text = text, Weight = weight };
-            XRTableRow R(params XRTableCell[] cells) { var r = new XRTableRow(); r.Cells.AddRange(cells); return r; }
             TopMargin = new TopMarginBand { HeightF = 50 };
             ReportHeader = new ReportHeaderBand { HeightF = 70 };
             ReportHeader.Controls.AddRange(new XRControl[] { XrPictureBox1 = new XRPictureBox { BoundsF = new RectangleF(0, 0, 120, 60) }, XrLabel1 = L("Data sheet TSK - winter and summer, with bypass", 130, 20, 520) });

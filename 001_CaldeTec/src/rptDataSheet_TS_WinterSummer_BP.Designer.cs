@@ -3,6 +3,7 @@ using System.Drawing;
 using Microsoft.VisualBasic.CompilerServices;
 using Microsoft.VisualBasic;
 using System.Runtime.CompilerServices;
+using static CaldeTec.ReportLayout;
 namespace CaldeTec
 {
     public partial class rptDataSheet_TS_WinterSummer_BP : DevExpress.XtraReports.UI.XtraReport
@@ -235,9 +236,6 @@ namespace CaldeTec
 
         private void InitializeComponent()
         {
-            XRLabel L(string text, float x, float y, float w) => new XRLabel { Text = text, BoundsF = new RectangleF(x, y, w, 20) };
-            XRTableCell C(string text = "", float weight = 1f) => new XRTableCell { Text = text, Weight = weight };
-            XRTableRow R(params XRTableCell[] cells) { var r = new XRTableRow(); r.Cells.AddRange(cells); return r; }
             TopMargin = new TopMarginBand { HeightF = 50 };
             ReportHeader = new ReportHeaderBand { HeightF = 70 };
             ReportHeader.Controls.AddRange(new XRControl[] { XrPictureBox1 = new XRPictureBox { BoundsF = new RectangleF(0, 0, 120, 60) }, XrLabel1 = L("Data sheet - winter and summer, with bypass", 130, 20, 520) });

@@ -1,5 +1,6 @@
 using DevExpress.XtraReports.UI;
 using System.Drawing;
+using static CaldeTec.ReportLayout;
 namespace CaldeTec
 {
 
@@ -702,9 +703,6 @@ namespace CaldeTec
 
         private void InitializeComponent()
         {
-            XRLabel L(string text, float x, float y, float w) => new XRLabel { Text = text, BoundsF = new RectangleF(x, y, w, 20) };
-            XRTableCell C(string text = "", float weight = 1f) => new XRTableCell { Text = text, Weight = weight };
-            XRTableRow R(params XRTableCell[] cells) { var r = new XRTableRow(); r.Cells.AddRange(cells); return r; }
             TopMargin = new TopMarginBand { HeightF = 50 };
             ReportHeader = new ReportHeaderBand { HeightF = 70 };
             ReportHeader.Controls.AddRange(new XRControl[] { XrLabel1 = L("Data sheet - winter, with bypass", 130, 20, 520) });

@@ -3,9 +3,9 @@
 # in the Dutch comma-decimal culture the program runs in.
 set -euo pipefail
 cd "$(dirname "$0")"
-dotnet build -nologo -v q 002_braretiaEngHol/tests/braretiaEngHol.Tests.vbproj
-dotnet build -nologo -v q 001_CaldeTec/tests/CaldeTec.Tests.csproj
+dotnet build -nologo -v q braretia.Eng.Hol/tests/braretiaEngHol.Tests.vbproj
+dotnet build -nologo -v q CaldeTec/tests/CaldeTec.Tests.csproj
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net462/xunit.console.exe"
 LANG=nl_NL.UTF-8 MONO_IOMAP=all xvfb-run -a mono "$runner" \
-  002_braretiaEngHol/tests/bin/Debug/net48/braretiaEngHol.Tests.dll \
-  001_CaldeTec/tests/bin/Debug/net48/CaldeTec.Tests.dll
+  braretia.Eng.Hol/tests/bin/Debug/net48/braretiaEngHol.Tests.dll \
+  CaldeTec/tests/bin/Debug/net48/CaldeTec.Tests.dll

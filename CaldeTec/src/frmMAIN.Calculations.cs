@@ -1,6 +1,3 @@
-#pragma warning disable RS0030 // Do not use banned APIs
-#pragma warning disable RS0030 // Do not use banned APIs
-#pragma warning disable RS0030 // Do not use banned APIs
 using System;
 using System.Diagnostics;
 using System.Windows.Forms;
@@ -116,7 +113,7 @@ public partial class frmMAIN : Form
 
             IsDirty = true;
         }
-        catch (Exception ex)
+        catch (Exception)
         {
 
 
@@ -164,7 +161,7 @@ public partial class frmMAIN : Form
 
             IsDirty = true;
         }
-        catch (Exception ex)
+        catch (Exception)
         {
 
         }
@@ -179,13 +176,11 @@ public partial class frmMAIN : Form
     /// </summary>
     private double AirDensity(int p, int t)
     {
-        double result = 0.0d;
         p = checked(p * 100);
         t = checked(t + 273);
         double r = 0.0288d;
         double gk = 8.31d;
-        result = r / gk * (p / (double)t);
-        return result;
+        return r / gk * (p / (double)t);
     }
 
     private double SaturationVaporPressure(int t)
@@ -359,7 +354,7 @@ public partial class frmMAIN : Form
                 txtExchanger_Quantity.Text = Conversions.ToString(mint1);
             }
         }
-        catch (Exception ex)
+        catch (Exception)
         {
         }
     }
@@ -418,7 +413,7 @@ public partial class frmMAIN : Form
                     txtiZA_Airflow.Text = Conversions.ToString(checked((int)Math.Round(Conversions.ToDouble(txtiZA_AirMassflow.Text) / airdensity)));
                 }
             }
-            catch (Exception ex)
+            catch (Exception)
             {
             }
         }

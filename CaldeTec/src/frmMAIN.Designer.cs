@@ -69,7 +69,7 @@ public partial class frmMAIN : System.Windows.Forms.Form
                 for (int valPairInd = 0, loopTo2 = (valuePairs.Length - 1);
                         valPairInd <= loopTo2; valPairInd++)
                 {
-                    var parVal = ((string)valuePairs[valPairInd]).Split('=');
+                    var parVal = valuePairs[valPairInd].Split('=');
                     // parVal(0) : Name of the parameter 
                     // parVal(1) : Value of the parameter
                     if (resInd == 1)
@@ -82,7 +82,7 @@ public partial class frmMAIN : System.Windows.Forms.Form
                             case "o_airflowzl1":
                                 {
                                     txtoWT_Airflow.Text = Conversions.ToString(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * WisselaarFactor);
-                                    txtoWT_Actualairflow.Text = Conversions.ToString(Math.Round((Conversions.ToInteger(txtoWT_Airflow.Text) / (AirDensity(Conversions.ToInteger(txtBarometricPressure.Text), Conversions.ToInteger(txtiWT_Temp.Text)) - (double)(airEnthalpy) + 1)), 0));
+                                    txtoWT_Actualairflow.Text = Conversions.ToString(Math.Round((Conversions.ToInteger(txtoWT_Airflow.Text) / (AirDensity(Conversions.ToInteger(txtBarometricPressure.Text), Conversions.ToInteger(txtiWT_Temp.Text)) - airEnthalpy + 1)), 0));
                                     break;
                                 }
 
@@ -179,7 +179,7 @@ public partial class frmMAIN : System.Windows.Forms.Form
                             case "o_psenzl1":
                                 {
                                     // Heatrecovery berekening NEN8081 standart
-                                    if (Conversions.ToInteger(txtiWT_Temp.Text) < (double)Conversions.ToInteger(txtiWA_Temp.Text))
+                                    if (Conversions.ToInteger(txtiWT_Temp.Text) < Conversions.ToInteger(txtiWA_Temp.Text))
                                     {
                                         txto2WT_Heatrecodry.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * WisselaarFactor, 2));
                                     }
@@ -200,7 +200,7 @@ public partial class frmMAIN : System.Windows.Forms.Form
                             case "o_ptotzl1":
                                 {
                                     // Heatrecovery berekening NEN8081 vochtig
-                                    if (Conversions.ToInteger(txtiWT_Temp.Text) < (double)Conversions.ToInteger(txtiWA_Temp.Text))
+                                    if (Conversions.ToInteger(txtiWT_Temp.Text) < Conversions.ToInteger(txtiWA_Temp.Text))
                                     {
                                         txto2WT_Heatrecowet.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * WisselaarFactor, 2));
                                     }
@@ -316,7 +316,7 @@ public partial class frmMAIN : System.Windows.Forms.Form
 
                             case "o_psenzl2":
                                 {
-                                    if (Conversions.ToInteger(txtiZT_Temp.Text) < (double)Conversions.ToInteger(txtiZA_Temp.Text))
+                                    if (Conversions.ToInteger(txtiZT_Temp.Text) < Conversions.ToInteger(txtiZA_Temp.Text))
                                     {
                                         txto2ZT_Heatrecodry.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * WisselaarFactor, 2));
                                     }
@@ -336,7 +336,7 @@ public partial class frmMAIN : System.Windows.Forms.Form
 
                             case "o_ptotzl2":
                                 {
-                                    if (Conversions.ToInteger(txtiZT_Temp.Text) < (double)Conversions.ToInteger(txtiZA_Temp.Text))
+                                    if (Conversions.ToInteger(txtiZT_Temp.Text) < Conversions.ToInteger(txtiZA_Temp.Text))
                                     {
                                         txto2ZT_Heatrecowet.Text = Conversions.ToString(Math.Round(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * WisselaarFactor, 2));
                                     }
@@ -419,7 +419,7 @@ public partial class frmMAIN : System.Windows.Forms.Form
                     }
                     else
                     {
-                        SetData(outputTable, ((string)parVal.GetValue(0)), ((string)parVal.GetValue(1)), resInd);
+                        SetData(outputTable, parVal[0], parVal[1], resInd);
                     }
                 }
             }
@@ -468,7 +468,7 @@ public partial class frmMAIN : System.Windows.Forms.Form
             GridView2.Columns[1].OptionsColumn.AllowEdit = false;
             GridView2.Columns[2].OptionsColumn.AllowEdit = false;
         }
-        catch (Exception ex)
+        catch (Exception)
         {
             txtErr.BackColor = System.Drawing.Color.LightSalmon;
             txtErr.Text = "Error calculating exchanger, please try again!";

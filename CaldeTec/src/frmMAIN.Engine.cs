@@ -44,14 +44,13 @@ namespace CaldeTec
             }
 
             WTWExchanger.BarometricPressure = Conversions.ToDouble(txtBarometricPressure.Text);
-            double dTemp2 = 0d;
             // TryParse acts only as a gate. The "NC" placeholder written by ResetSomeItems and the
             // error paths does not parse, so it becomes 0 instead of throwing.
-            if (double.TryParse(txtNorm308_Capacity.Text, out dTemp2))
+            if (double.TryParse(txtNorm308_Capacity.Text, out _))
                 WTWExchanger.Norm308_Capacity = Conversions.ToDouble(txtNorm308_Capacity.Text);
             else
                 WTWExchanger.Norm308_Capacity = 0d;
-            if (double.TryParse(txtNorm308_Efficiency.Text, out dTemp2))
+            if (double.TryParse(txtNorm308_Efficiency.Text, out _))
                 WTWExchanger.Norm308_Efficiency = Conversions.ToDouble(txtNorm308_Efficiency.Text);
             else
                 WTWExchanger.Norm308_Efficiency = 0d;
@@ -197,7 +196,6 @@ namespace CaldeTec
                 _InputData.Columns.Add("Waarde", typeof(string));
                 DataColumn dcNote = _InputData.Columns.Add("Omschrijving", typeof(string));
                 dcNote.ReadOnly = true;
-                dcNote = null;
 
                 int iRes;
                 // A new engine is created and started on every call, using DataPath and
@@ -241,7 +239,7 @@ namespace CaldeTec
                     // row holds name, empty value and note.
                     if (sArray[i].StartsWith("i_", System.StringComparison.OrdinalIgnoreCase))
                     {
-                        DataRow nuwerij = _InputData.Rows.Add(new object[] { sArray[i], "", GetNote(sArray[i]) });
+                        _InputData.Rows.Add(new object[] { sArray[i], "", GetNote(sArray[i]) });
                     }
                 }
 
@@ -279,7 +277,7 @@ namespace CaldeTec
                 GridView1.Columns["Omschrijving"].OptionsColumn.AllowEdit = false;
                 _InputData.Dispose();
             }
-            catch (Exception ex)
+            catch (Exception)
             {
                 txtErr.BackColor = System.Drawing.Color.LightSalmon;
                 txtErr.Text = "Error calculating exchanger, please try again!";
@@ -500,7 +498,7 @@ namespace CaldeTec
                 // own service before this call is reached.
                 oInterface.ServiceEnd();
             }
-            catch (Exception ex)
+            catch (Exception)
             {
                 txtNorm308_Capacity.Text = "NC";
                 txtNorm308_Efficiency.Text = "NC";
@@ -526,7 +524,7 @@ namespace CaldeTec
                 // Conversion.Str always writes a period as the decimal sign and puts a leading
                 // space before non-negative numbers. For example, 1.5 becomes " 1.5", and the Trim
                 // below removes that space.
-                sValue = Conversions.ToString(Conversion.Str(oValue));
+                sValue = Conversion.Str(oValue);
             }
 
             // The separator is written only before the second and later fields, which gives

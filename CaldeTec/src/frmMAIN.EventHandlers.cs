@@ -408,8 +408,7 @@ namespace CaldeTec
 			{
 				// Any exception is shown to the user, and the flyout stays open.
 				ProjectData.SetProjectError(ex);
-				Exception ex1 = ex;
-				MessageBox.Show(ex1.Message, "Data sheet", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				MessageBox.Show(ex.Message, "Data sheet", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 				ProjectData.ClearProjectError();
 			}
 		}
@@ -457,7 +456,6 @@ namespace CaldeTec
 			catch (Exception ex)
 			{
 				ProjectData.SetProjectError(ex);
-				Exception ex1 = ex;
 				ProjectData.ClearProjectError();
 			}
             IsDirty = true;
@@ -469,8 +467,8 @@ namespace CaldeTec
 			// empty height asks nothing.
 			if (Operators.CompareString(txtBypass_Height.Text, string.Empty, false) != 0 && Conversions.ToDouble(txtBypass_Height.Text) > WTWX_OpeningsHoogte)
 			{
-				MsgBoxResult response = (MsgBoxResult)MessageBox.Show("Bypass height is greater then Exchanger height, continue?", "Attention ", MessageBoxButtons.OKCancel, MessageBoxIcon.Information);
-				if (response == MsgBoxResult.Cancel)
+				DialogResult response = MessageBox.Show("Bypass height is greater then Exchanger height, continue?", "Attention ", MessageBoxButtons.OKCancel, MessageBoxIcon.Information);
+				if (response == DialogResult.Cancel)
 					txtBypass_Height.Text = Conversions.ToString(WTWX_OpeningsHoogte);
 			}
 		}

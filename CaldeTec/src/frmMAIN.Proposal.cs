@@ -3,7 +3,6 @@ using System.Data;
 using System.Drawing;
 using System.Diagnostics;
 using System.Linq;
-using System.Runtime.CompilerServices;
 using System.Windows.Forms;
 using DevExpress.XtraEditors;
 using Microsoft.VisualBasic;
@@ -20,14 +19,13 @@ namespace CaldeTec
         /// </summary>
         private DataTable ShowResult_ProposeSelection()
         {
-            DataTable returnValue = default(DataTable);
             try
             {
                 // Winter and summer air densities are computed from the entered barometric
                 // pressure and the rounded reference temperatures; a non-numeric pressure throws
                 // into the catch.
-                double winterDichtheid = AirDensity(Conversions.ToInteger(this.txtBarometricPressure.Text), (int)Math.Round((double)this._ProgramSettings.AirdensityWinterRefTemp));
-                double zomerDichtheid = AirDensity(Conversions.ToInteger(this.txtBarometricPressure.Text), (int)Math.Round((double)this._ProgramSettings.AirdensityZomerRefTemp));
+                double winterDichtheid = AirDensity(Conversions.ToInteger(this.txtBarometricPressure.Text), (int)Math.Round(this._ProgramSettings.AirdensityWinterRefTemp));
+                double zomerDichtheid = AirDensity(Conversions.ToInteger(this.txtBarometricPressure.Text), (int)Math.Round(this._ProgramSettings.AirdensityZomerRefTemp));
                 int iNumberOfResults = this.oInterface.NumberOfResults();
                 // With no results the error box is coloured, both norm fields show "NC", and null
                 // is returned instead of an empty table.
@@ -49,14 +47,12 @@ namespace CaldeTec
                     // by its note text.
                     oNewTable.PrimaryKey = new DataColumn[] { oNewTable.Columns[0] };
                     int iColumnIndex = 1;
-                    int upper = iNumberOfResults;
-                    for (int iProposal = 1; iProposal <= upper; iProposal++)
+                    for (int iProposal = 1; iProposal <= iNumberOfResults; iProposal++)
                     {
                         string sSelectionResult = "";
                         
-                        var withBlock = this.oInterface;
                         // Proposals are numbered from 1 up to the count reported by the engine.
-                        int iError = withBlock.GetResult(iProposal, ref sSelectionResult);
+                        int iError = this.oInterface.GetResult(iProposal, ref sSelectionResult);
                         // The first engine error ends the whole build, so proposals already added
                         // are discarded and null is returned.
                         if (iError != 0)
@@ -398,7 +394,7 @@ namespace CaldeTec
                 // Any exception is shown to the user and the method falls through to return null.
                 Interaction.MsgBox(ex.Message, MsgBoxStyle.OkOnly);
             }
-            return returnValue;
+            return null;
         }
 
         private void SetData(DataTable oTable, string sField, object oData, int iIndex = 1)
@@ -409,14 +405,13 @@ namespace CaldeTec
             oRow.BeginEdit();
             // String data is stored as it is; anything else goes through Str, which formats
             // numbers with a leading space for positive values and a dot as decimal separator.
-            if (Information.VarType(RuntimeHelpers.GetObjectValue(oData)) == VariantType.String)
-                oRow[iIndex] = RuntimeHelpers.GetObjectValue(oData);
+            if (Information.VarType(oData) == VariantType.String)
+                oRow[iIndex] = oData;
             else
             {
-                oRow[iIndex] = Conversions.ToString(Conversion.Str(RuntimeHelpers.GetObjectValue(oData)));
+                oRow[iIndex] = Conversion.Str(oData);
             }
             oRow.EndEdit();
-            oRow = null;
         }
     }
 }

@@ -45,7 +45,7 @@ namespace CaldeTec
 
 				string sResult = "";
 
-				int n = oInterface.GetResult(1, ref sResult);
+				oInterface.GetResult(1, ref sResult);
 
 				int indexStart = 0;
 				int indexEnd = 0;
@@ -89,7 +89,7 @@ namespace CaldeTec
 
 				string sResult = "";
 
-				int n = oInterface.GetResult(1, ref sResult);
+				oInterface.GetResult(1, ref sResult);
 
 				//sync flowtype met wisselaar type
 				if (_ProgramSettings.CalculationType == Data_ProgramSettings.WisselaarModel.TSK) {
@@ -106,7 +106,7 @@ namespace CaldeTec
 					var arrValues2 = Strings.Split(Strings.Mid(sResult, indexStart, indexEnd - indexStart), "=");
 
 					//o2WT Pressdrop on standard condition = o_dpat_zl1 + o_velo_zl1 * extra loss splitter
-					this.txto2WT_PressdropStandardCondition.Text = Conversions.ToString(System.Math.Round(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) + Conversions.ToDouble(Strings.Replace(arrValues2[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * Conversions.ToDouble(My.MySettingsProperty.Settings.WisselaarCombi_ExtraWeerstand), 0));
+					this.txto2WT_PressdropStandardCondition.Text = Conversions.ToString(System.Math.Round(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) + Conversions.ToDouble(Strings.Replace(arrValues2[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * My.MySettingsProperty.Settings.WisselaarCombi_ExtraWeerstand, 0));
 
 					//o_dpat_al1;     hr_pressure drop lp-side
 					indexStart = Strings.InStr(Strings.LCase(sResult), "o_dpatal1", Microsoft.VisualBasic.CompareMethod.Binary);
@@ -118,7 +118,7 @@ namespace CaldeTec
 					arrValues2 = Strings.Split(Strings.Mid(sResult, indexStart, indexEnd - indexStart), "=");
 
 					//o2WA Pressdrop on standard condition = o_dpat_al1 + o_velo_al1 * extra loss splitter
-					this.txto2WA_PressdropStandardCondition.Text = Conversions.ToString(System.Math.Round(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) + Conversions.ToDouble(Strings.Replace(arrValues2[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * Conversions.ToDouble(My.MySettingsProperty.Settings.WisselaarCombi_ExtraWeerstand), 0));
+					this.txto2WA_PressdropStandardCondition.Text = Conversions.ToString(System.Math.Round(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) + Conversions.ToDouble(Strings.Replace(arrValues2[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * My.MySettingsProperty.Settings.WisselaarCombi_ExtraWeerstand, 0));
 
 					//o_dpat_zl2;     cw_pressure drops 
 					indexStart = Strings.InStr(Strings.LCase(sResult), "o_dpatzl2", Microsoft.VisualBasic.CompareMethod.Binary);
@@ -130,7 +130,7 @@ namespace CaldeTec
 					arrValues2 = Strings.Split(Strings.Mid(sResult, indexStart, indexEnd - indexStart), "=");
 
 					//o2ZT Pressdrop on standard condition = o_dpat_zl2 + o_velo_zl2 * extra loss splitter
-					this.txto2ZT_PressdropStandardCondition.Text = Conversions.ToString(System.Math.Round(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) + Conversions.ToDouble(Strings.Replace(arrValues2[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * Conversions.ToDouble(My.MySettingsProperty.Settings.WisselaarCombi_ExtraWeerstand), 0));
+					this.txto2ZT_PressdropStandardCondition.Text = Conversions.ToString(System.Math.Round(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) + Conversions.ToDouble(Strings.Replace(arrValues2[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * My.MySettingsProperty.Settings.WisselaarCombi_ExtraWeerstand, 0));
 
 					//o_dpat_al2;     hr_cw_pressure drop lp-side
 					indexStart = Strings.InStr(Strings.LCase(sResult), "o_dpatal2", Microsoft.VisualBasic.CompareMethod.Binary);
@@ -142,7 +142,7 @@ namespace CaldeTec
 					arrValues2 = Strings.Split(Strings.Mid(sResult, indexStart, indexEnd - indexStart), "=");
 
 					//o2ZA Pressdrop on standard condition = o_dpat_al2 + o_velo_al2 * extra loss splitter
-					this.txto2ZA_PressdropStandardCondition.Text = Conversions.ToString(System.Math.Round(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) + Conversions.ToDouble(Strings.Replace(arrValues2[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * Conversions.ToDouble(My.MySettingsProperty.Settings.WisselaarCombi_ExtraWeerstand), 0));
+					this.txto2ZA_PressdropStandardCondition.Text = Conversions.ToString(System.Math.Round(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) + Conversions.ToDouble(Strings.Replace(arrValues2[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)) * My.MySettingsProperty.Settings.WisselaarCombi_ExtraWeerstand, 0));
 				} else {
 					int indexStart = 0;
 					int indexEnd = 0;
@@ -155,7 +155,7 @@ namespace CaldeTec
 					this.txto2WT_PressdropStandardCondition.Text = Conversions.ToString(System.Math.Round(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)), 0));
 
 					//o_dpat_al1;     hr_pressure drop lp-side
-					n = oInterface.GetResult(1, ref sResult);
+					oInterface.GetResult(1, ref sResult);
 					indexStart = Strings.InStr(Strings.LCase(sResult), "o_dpatal1", Microsoft.VisualBasic.CompareMethod.Binary);
 					indexEnd = Strings.InStr(indexStart + 1, sResult, ";", Microsoft.VisualBasic.CompareMethod.Binary);
 					arrValues = Strings.Split(Strings.Mid(sResult, indexStart, indexEnd - indexStart), "=");
@@ -163,7 +163,7 @@ namespace CaldeTec
 					this.txto2WA_PressdropStandardCondition.Text = Conversions.ToString(System.Math.Round(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)), 0));
 
 					//o_dpat_zl2;     cw_pressure drops 
-					n = oInterface.GetResult(1, ref sResult);
+					oInterface.GetResult(1, ref sResult);
 					indexStart = Strings.InStr(Strings.LCase(sResult), "o_dpatzl2", Microsoft.VisualBasic.CompareMethod.Binary);
 					indexEnd = Strings.InStr(indexStart + 1, sResult, ";", Microsoft.VisualBasic.CompareMethod.Binary);
 					arrValues = Strings.Split(Strings.Mid(sResult, indexStart, indexEnd - indexStart), "=");
@@ -171,7 +171,7 @@ namespace CaldeTec
 					this.txto2ZT_PressdropStandardCondition.Text = Conversions.ToString(System.Math.Round(Conversions.ToDouble(Strings.Replace(arrValues[1], ".", DecimalSign, 1, -1, Microsoft.VisualBasic.CompareMethod.Binary)), 0));
 
 					//o_dpat_al2;     hr_cw_pressure drop lp-side
-					n = oInterface.GetResult(1, ref sResult);
+					oInterface.GetResult(1, ref sResult);
 					indexStart = Strings.InStr(Strings.LCase(sResult), "o_dpatal2", Microsoft.VisualBasic.CompareMethod.Binary);
 					indexEnd = Strings.InStr(indexStart + 1, sResult, ";", Microsoft.VisualBasic.CompareMethod.Binary);
 					arrValues = Strings.Split(Strings.Mid(sResult, indexStart, indexEnd - indexStart), "=");

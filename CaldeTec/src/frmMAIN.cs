@@ -201,7 +201,7 @@ namespace CaldeTec
         {
             // ServiceEnd is called once, and the field is cleared afterwards so a second close
             // cannot call it again.
-            if ((object)oInterface != null)
+            if (oInterface != null)
             {
                 oInterface.ServiceEnd();
                 oInterface = null;
@@ -345,7 +345,6 @@ namespace CaldeTec
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                Exception err = ex;
                 ProjectData.ClearProjectError();
             }
 
@@ -375,7 +374,6 @@ namespace CaldeTec
                 catch (Exception ex)
                 {
                     ProjectData.SetProjectError(ex);
-                    Exception e1 = ex;
                     MessageBox.Show("Please enter a correct nummeric value");
                     txtBypass_MaxAirVelocity.EditValue = 1;
                     ProjectData.ClearProjectError();
@@ -401,7 +399,6 @@ namespace CaldeTec
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                Exception err = ex;
                 ProjectData.ClearProjectError();
             }
 

@@ -178,9 +178,9 @@ public partial class frmMAIN : Form
     {
         p = checked(p * 100);
         t = checked(t + 273);
-        double r = 0.0288d;
-        double gk = 8.31d;
-        return r / gk * (p / (double)t);
+        double molarMass = 0.0288d;
+        double gasConstant = 8.31d;
+        return molarMass / gasConstant * (p / (double)t);
     }
 
     private double SaturationVaporPressure(int t)
@@ -202,7 +202,7 @@ public partial class frmMAIN : Form
         return result;
     }
 
-    private double MixingRation(int t, int h)
+    private double MixingRatio(int t, int h)
     {
         double result;
         double vaporPressure = VaporPressure(t, h);
@@ -238,7 +238,7 @@ public partial class frmMAIN : Form
 
     private double Enthalpy(int t, double mr)
     {
-        // Enthalpy is in kJ/kg of dry air. mr is expected in g/kg, as MixingRation returns, hence
+        // Enthalpy is in kJ/kg of dry air. mr is expected in g/kg, as MixingRatio returns, hence
         // the division by 1000.
         return 1.007d * t - 0.026d + mr / 1000.0d * (2501.0d + 1.84d * t);
     }
@@ -314,44 +314,44 @@ public partial class frmMAIN : Form
 
             // When the width is an exact multiple, it uses whole units of the maximum width and
             // integer division.
-            double tt1 = btot % WTWX_MaxBreedte;
-            if (tt1 == 0.0d)
+            double maxWidthRemainder = btot % WTWX_MaxBreedte;
+            if (maxWidthRemainder == 0.0d)
             {
                 lbxWisselaars.Items.Add(Conversions.ToString(checked((int)Math.Round(btot)) / WTWX_MaxBreedte) + " x " + Conversion.Str(WTWX_MaxBreedte));
                 txtExchanger_Quantity.Text = Conversions.ToString(checked((int)Math.Round(btot)) / WTWX_MaxBreedte);
                 return;
             }
 
-            double tt2 = btot - Math.Floor(btot);
+            double fraction = btot - Math.Floor(btot);
             // One more unit than fits whole at the maximum width. For example, with btot = 2500
             // and a maximum of 1000, this gives 3 units.
-            int mint1 = checked((int)Math.Round(Math.Floor(btot / WTWX_MaxBreedte) + 1.0d));
-            // mint2 is the integer remainder of spreading the width over mint1 units: 2500 % 3 =
-            // 1, so mint3 = 2499 / 3 = 833.
-            double mint2 = Math.Floor(Math.Floor(btot)) % mint1;
-            int mint3 = checked((int)Math.Round((Math.Floor(btot) - mint2) / mint1));
+            int unitCount = checked((int)Math.Round(Math.Floor(btot / WTWX_MaxBreedte) + 1.0d));
+            // remainder is the integer remainder of spreading the width over unitCount units:
+            // 2500 % 3 = 1, so unitWidth = 2499 / 3 = 833.
+            double remainder = Math.Floor(Math.Floor(btot)) % unitCount;
+            int unitWidth = checked((int)Math.Round((Math.Floor(btot) - remainder) / unitCount));
             // This is true when there is an integer remainder or a fractional millimetre. Either
             // one is added to the last unit, for example "2 x 833" then "1 x 834".
-            if ((checked((long)Math.Round(mint2)) | (-(tt2 > 0.0 ? 1 : 0))) != 0L)
+            if ((checked((long)Math.Round(remainder)) | (-(fraction > 0.0 ? 1 : 0))) != 0L)
             {
-                // For a single unit, mint2 is always 0 (anything % 1), so only the fraction is
+                // For a single unit, remainder is always 0 (anything % 1), so only the fraction is
                 // added back.
-                if (mint1 == 1)
+                if (unitCount == 1)
                 {
-                    lbxWisselaars.Items.Add("1 x " + Conversions.ToString(mint3 + tt2));
-                    txtExchanger_Quantity.Text = Conversions.ToString(mint1);
+                    lbxWisselaars.Items.Add("1 x " + Conversions.ToString(unitWidth + fraction));
+                    txtExchanger_Quantity.Text = Conversions.ToString(unitCount);
                 }
                 else
                 {
-                    lbxWisselaars.Items.Add(Conversions.ToString(checked(mint1 - 1)) + " x " + Conversions.ToString(mint3));
-                    lbxWisselaars.Items.Add("1 x " + Conversions.ToString(mint3 + tt2 + mint2));
-                    txtExchanger_Quantity.Text = Conversions.ToString(mint1);
+                    lbxWisselaars.Items.Add(Conversions.ToString(checked(unitCount - 1)) + " x " + Conversions.ToString(unitWidth));
+                    lbxWisselaars.Items.Add("1 x " + Conversions.ToString(unitWidth + fraction + remainder));
+                    txtExchanger_Quantity.Text = Conversions.ToString(unitCount);
                 }
             }
             else
             {
-                lbxWisselaars.Items.Add(Conversions.ToString(mint1) + " x " + Conversions.ToString(mint3));
-                txtExchanger_Quantity.Text = Conversions.ToString(mint1);
+                lbxWisselaars.Items.Add(Conversions.ToString(unitCount) + " x " + Conversions.ToString(unitWidth));
+                txtExchanger_Quantity.Text = Conversions.ToString(unitCount);
             }
         }
         catch (Exception)

@@ -20,8 +20,8 @@ public partial class frmMAIN : System.Windows.Forms.Form
     {
 
         try {
-            double airEnthalpy = AirDensity(Conversions.ToInteger(txtBarometricPressure.Text), (int)Math.Round(_ProgramSettings.AirdensityWinterRefTemp));
-            double airEnthalpy2 = AirDensity(Conversions.ToInteger(txtBarometricPressure.Text), (int)Math.Round(_ProgramSettings.AirdensityZomerRefTemp));
+            double winterDichtheid = AirDensity(Conversions.ToInteger(txtBarometricPressure.Text), (int)Math.Round(_ProgramSettings.AirdensityWinterRefTemp));
+            double zomerDichtheid = AirDensity(Conversions.ToInteger(txtBarometricPressure.Text), (int)Math.Round(_ProgramSettings.AirdensityZomerRefTemp));
             int numResults = oInterface.NumberOfResults();
 
             if (numResults == 0)
@@ -82,14 +82,14 @@ public partial class frmMAIN : System.Windows.Forms.Form
                             case "o_airflowzl1":
                                 {
                                     txtoWT_Airflow.Text = Conversions.ToString(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * WisselaarFactor);
-                                    txtoWT_Actualairflow.Text = Conversions.ToString(Math.Round((Conversions.ToInteger(txtoWT_Airflow.Text) / (AirDensity(Conversions.ToInteger(txtBarometricPressure.Text), Conversions.ToInteger(txtiWT_Temp.Text)) - airEnthalpy + 1)), 0));
+                                    txtoWT_Actualairflow.Text = Conversions.ToString(Math.Round((Conversions.ToInteger(txtoWT_Airflow.Text) / (AirDensity(Conversions.ToInteger(txtBarometricPressure.Text), Conversions.ToInteger(txtiWT_Temp.Text)) - winterDichtheid + 1)), 0));
                                     break;
                                 }
 
                             case "o_airflowal1":
                                 {
                                     txtoWA_Airflow.Text = Conversions.ToString(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * WisselaarFactor);
-                                    txtoWA_Actualairflow.Text = Conversions.ToString(Math.Round((Conversions.ToInteger(txtoWA_Airflow.Text) * (airEnthalpy - AirDensity(Conversions.ToInteger(txtBarometricPressure.Text), Conversions.ToInteger(txtiWA_Temp.Text)) + 1)), 0));
+                                    txtoWA_Actualairflow.Text = Conversions.ToString(Math.Round((Conversions.ToInteger(txtoWA_Airflow.Text) * (winterDichtheid - AirDensity(Conversions.ToInteger(txtBarometricPressure.Text), Conversions.ToInteger(txtiWA_Temp.Text)) + 1)), 0));
                                     break;
                                 }
 
@@ -221,14 +221,14 @@ public partial class frmMAIN : System.Windows.Forms.Form
                             case "o_airflowzl2":
                                 {
                                     txtoZT_Airflow.Text = Conversions.ToString(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * WisselaarFactor);
-                                    txtoZT_Actualairflow.Text = Conversions.ToString(Math.Round((Conversions.ToInteger(txtoZT_Airflow.Text) * (airEnthalpy2 - AirDensity(Conversions.ToInteger(txtBarometricPressure.Text), Conversions.ToInteger(txtiZT_Temp.Text)) + 1)), 0));
+                                    txtoZT_Actualairflow.Text = Conversions.ToString(Math.Round((Conversions.ToInteger(txtoZT_Airflow.Text) * (zomerDichtheid - AirDensity(Conversions.ToInteger(txtBarometricPressure.Text), Conversions.ToInteger(txtiZT_Temp.Text)) + 1)), 0));
                                     break;
                                 }
 
                             case "o_airflowal2":
                                 {
                                     txtoZA_Airflow.Text = Conversions.ToString(Conversions.ToDouble(Strings.Replace(parVal[1], ".", DecimalSign, 1, -1, CompareMethod.Binary)) * WisselaarFactor);
-                                    txtoZA_Actualairflow.Text = Conversions.ToString(Math.Round((Conversions.ToInteger(txtoZA_Airflow.Text) * (airEnthalpy2 - AirDensity(Conversions.ToInteger(txtBarometricPressure.Text), Conversions.ToInteger(txtiZA_Temp.Text)) + 1)), 0));
+                                    txtoZA_Actualairflow.Text = Conversions.ToString(Math.Round((Conversions.ToInteger(txtoZA_Airflow.Text) * (zomerDichtheid - AirDensity(Conversions.ToInteger(txtBarometricPressure.Text), Conversions.ToInteger(txtiZA_Temp.Text)) + 1)), 0));
                                     break;
                                 }
 
@@ -442,20 +442,20 @@ public partial class frmMAIN : System.Windows.Forms.Form
             txtoZT_RH.Text = txtiZT_RH.Text;
             txtoZA_RH.Text = txtiZA_RH.Text;
             // Watercontent berekenen (nodig voor enthalpie)
-            txtoWT_Watercontent.Text = Conversions.ToString(Math.Round(MixingRation(Conversions.ToInteger(txtoWT_Temp.Text), Conversions.ToInteger(txtoWT_RH.Text)), 2));
-            txtoWA_Watercontent.Text = Conversions.ToString(Math.Round(MixingRation(Conversions.ToInteger(txtoWA_Temp.Text), Conversions.ToInteger(txtoWA_RH.Text)), 2));
-            txtoZT_Watercontent.Text = Conversions.ToString(Math.Round(MixingRation(Conversions.ToInteger(txtoZT_Temp.Text), Conversions.ToInteger(txtoZT_RH.Text)), 2));
-            txtoZA_Watercontent.Text = Conversions.ToString(Math.Round(MixingRation(Conversions.ToInteger(txtoZA_Temp.Text), Conversions.ToInteger(txtoZA_RH.Text)), 2));
+            txtoWT_Watercontent.Text = Conversions.ToString(Math.Round(MixingRatio(Conversions.ToInteger(txtoWT_Temp.Text), Conversions.ToInteger(txtoWT_RH.Text)), 2));
+            txtoWA_Watercontent.Text = Conversions.ToString(Math.Round(MixingRatio(Conversions.ToInteger(txtoWA_Temp.Text), Conversions.ToInteger(txtoWA_RH.Text)), 2));
+            txtoZT_Watercontent.Text = Conversions.ToString(Math.Round(MixingRatio(Conversions.ToInteger(txtoZT_Temp.Text), Conversions.ToInteger(txtoZT_RH.Text)), 2));
+            txtoZA_Watercontent.Text = Conversions.ToString(Math.Round(MixingRatio(Conversions.ToInteger(txtoZA_Temp.Text), Conversions.ToInteger(txtoZA_RH.Text)), 2));
             // Enthalpie berekenen 
             txtoWT_Enthalpy.Text = Conversions.ToString(Math.Round(Enthalpy(Conversions.ToInteger(txtoWT_Temp.Text), Conversions.ToDouble(txtoWT_Watercontent.Text)), 2));
             txtoWA_Enthalpy.Text = Conversions.ToString(Math.Round(Enthalpy(Conversions.ToInteger(txtoWA_Temp.Text), Conversions.ToDouble(txtoWA_Watercontent.Text)), 2));
             txtoZT_Enthalpy.Text = Conversions.ToString(Math.Round(Enthalpy(Conversions.ToInteger(txtoZT_Temp.Text), Conversions.ToDouble(txtoZT_Watercontent.Text)), 2));
             txtoZA_Enthalpy.Text = Conversions.ToString(Math.Round(Enthalpy(Conversions.ToInteger(txtoZA_Temp.Text), Conversions.ToDouble(txtoZA_Watercontent.Text)), 2));
 
-            txto2WT_Watercontent.Text = Conversions.ToString(Math.Round(MixingRation(Conversions.ToInteger(txto2WT_Temp.Text), Conversions.ToInteger(txto2WT_RH.Text)), 2));
-            txto2WA_Watercontent.Text = Conversions.ToString(Math.Round(MixingRation(Conversions.ToInteger(txto2WA_Temp.Text), Conversions.ToInteger(txto2WA_RH.Text)), 2));
-            txto2ZT_Watercontent.Text = Conversions.ToString(Math.Round(MixingRation(Conversions.ToInteger(txto2ZT_Temp.Text), Conversions.ToInteger(txto2ZT_RH.Text)), 2));
-            txto2ZA_Watercontent.Text = Conversions.ToString(Math.Round(MixingRation(Conversions.ToInteger(txto2ZA_Temp.Text), Conversions.ToInteger(txto2ZA_RH.Text)), 2));
+            txto2WT_Watercontent.Text = Conversions.ToString(Math.Round(MixingRatio(Conversions.ToInteger(txto2WT_Temp.Text), Conversions.ToInteger(txto2WT_RH.Text)), 2));
+            txto2WA_Watercontent.Text = Conversions.ToString(Math.Round(MixingRatio(Conversions.ToInteger(txto2WA_Temp.Text), Conversions.ToInteger(txto2WA_RH.Text)), 2));
+            txto2ZT_Watercontent.Text = Conversions.ToString(Math.Round(MixingRatio(Conversions.ToInteger(txto2ZT_Temp.Text), Conversions.ToInteger(txto2ZT_RH.Text)), 2));
+            txto2ZA_Watercontent.Text = Conversions.ToString(Math.Round(MixingRatio(Conversions.ToInteger(txto2ZA_Temp.Text), Conversions.ToInteger(txto2ZA_RH.Text)), 2));
 
             txto2WT_Enthalpy.Text = Conversions.ToString(Math.Round(Enthalpy(Conversions.ToInteger(txto2WT_Temp.Text), Conversions.ToDouble(txto2WT_Watercontent.Text)), 2));
             txto2WA_Enthalpy.Text = Conversions.ToString(Math.Round(Enthalpy(Conversions.ToInteger(txto2WA_Temp.Text), Conversions.ToDouble(txto2WA_Watercontent.Text)), 2));

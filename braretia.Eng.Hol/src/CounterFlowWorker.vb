@@ -1078,7 +1078,7 @@ Public Class CounterFlowWorker
 
         Dim dSScreenLengthSG As Double
         Dim dHKanteP, dHBreiteP, dFThickP, dKantegesP, dKanteeinzP, dDiagonalBlockP As Double
-        Dim dPlateTypeP, dPlateAbstandP, dPlateAbstandKP, dBreiteEinzelP, dAwaterMassFlows, dAairMassFlows As Double
+        Dim dPlateTypeP, dPlateAbstandP, dPlateAbstandKP, dBreiteEinzelP, dAnstromoldP, dPaketBreiteP As Double
         Dim dMaxP As Double
         Dim dSPacket As Integer
 
@@ -1116,10 +1116,10 @@ Public Class CounterFlowWorker
         dSPacket = Math.Ceiling(dBreiteEinzelP / oPTBase.MaxCubeT12)
         ' (EdgeT5 − HolmEdge) × (packet width − HolmWidth), summed over the packets and
         ' divided by 10^6. Example: (600 − 20) × (1200/3 − 10) × 3 / 10^6 = 0.6786.
-        dAwaterMassFlows = ((dKantegesP - dHKanteP) * (dBreiteEinzelP / dSPacket - dHBreiteP) * 1 * dSPacket) / 1000 / 1000
-        dAairMassFlows = dBreiteEinzelP
+        dAnstromoldP = ((dKantegesP - dHKanteP) * (dBreiteEinzelP / dSPacket - dHBreiteP) * 1 * dSPacket) / 1000 / 1000
+        dPaketBreiteP = dBreiteEinzelP
 
-        dSScreenLengthSG = dAairMassFlows / dKanteeinzP
+        dSScreenLengthSG = dPaketBreiteP / dKanteeinzP
 
         ' Dictionary.Item throws KeyNotFoundException when MAXP is missing, before any season
         ' is computed.
@@ -1128,10 +1128,9 @@ Public Class CounterFlowWorker
         ' With CalcMode.Both both seasons run. They share only the iTab fields and the scratch
         ' values, which each sets before use, so their order does not matter.
         If iSeasonP = CalcMode.Both Or iSeasonP = CalcMode.Winter Then
-            ' Arguments go in by position, so the names change on the way in. dAwaterMassFlows
-            ' arrives as dAnstromoldP and dAairMassFlows (the width after the bypass) arrives
-            ' as dPaketBreiteP. The packet count dSPacket arrives as dT12P, so every "per
-            ' dT12P" term in the season subs is per packet.
+            ' Arguments go in by position; dPaketBreiteP is the width after the bypass. The
+            ' packet count dSPacket arrives as dT12P, so every "per dT12P" term in the season
+            ' subs is per packet.
             CalcWinter(dBreiteEinzelP,
                        dSAirflowWP,
                        dSTempWP,
@@ -1147,8 +1146,8 @@ Public Class CounterFlowWorker
                        dPlateTypeP,
                        dPlateAbstandKP,
                        dMaxP,
-                       dAwaterMassFlows,
-                       dAairMassFlows,
+                       dAnstromoldP,
+                       dPaketBreiteP,
                        dSPacket,
                        iNoInSeriesP,
                        oOut.IBaseMode,
@@ -1172,8 +1171,8 @@ Public Class CounterFlowWorker
                        dPlateTypeP,
                        dPlateAbstandKP,
                        dMaxP,
-                       dAwaterMassFlows,
-                       dAairMassFlows,
+                       dAnstromoldP,
+                       dPaketBreiteP,
                        dSPacket,
                        iNoInSeriesP,
                        oOut.IBaseMode,
@@ -1186,7 +1185,7 @@ Public Class CounterFlowWorker
         ' packet count arrives as dT12P. CreateResult reads the fields of both seasons. A
         ' season not computed in this call keeps whatever this instance held before, which is
         ' zero on a fresh instance.
-        CreateResult(oOut, oPTBase, oPar, dBreiteEinzelP, dSAirflowSP, dSTempSP, dSRHumSP, dEAirflowSP, dETempSP, dERHumSP, dPressureP, dHKanteP, dHBreiteP, dFThickP, dKantegesP, dKanteeinzP, dDiagonalBlockP, dPlateTypeP, dPlateAbstandP, dPlateAbstandKP, dAwaterMassFlows, dAairMassFlows, dSScreenLengthSG, dSPacket, iNoInSeriesP, dBypLenP)
+        CreateResult(oOut, oPTBase, oPar, dBreiteEinzelP, dSAirflowSP, dSTempSP, dSRHumSP, dEAirflowSP, dETempSP, dERHumSP, dPressureP, dHKanteP, dHBreiteP, dFThickP, dKantegesP, dKanteeinzP, dDiagonalBlockP, dPlateTypeP, dPlateAbstandP, dPlateAbstandKP, dAnstromoldP, dPaketBreiteP, dSScreenLengthSG, dSPacket, iNoInSeriesP, dBypLenP)
 
     End Sub
 
@@ -1299,8 +1298,7 @@ Public Class CounterFlowWorker
         dSAirSpeed45W = dSAirSpeed90W * Math.Sqrt(2)
         dEAirSpeed45W = dEAirSpeed90W * Math.Sqrt(2)
 
-        ' Divides by the area Work computed as dAwaterMassFlows, which is passed in as
-        ' dAnstromoldP.
+        ' Divides by the area Work computed as dAnstromoldP.
         dSAirSpeedOldW = dSAirFlowW / dAnstromoldP / 3600
         dEAirSpeedOldW = dEAirFlowW / dAnstromoldP / 3600
 

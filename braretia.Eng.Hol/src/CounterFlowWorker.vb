@@ -511,17 +511,17 @@ Public Class CounterFlowWorker
 #Region "dSSaturationHumidity"
     Dim dSSaturationHumidityW As Double
 #End Region
-#Region "dEEastRaceTempC"
-    Dim dEEastRaceTempCW As Double
+#Region "dEExitTempC"
+    Dim dEExitTempCW As Double
 #End Region
-#Region "dSEastRaceTempC"
-    Dim dSEastRaceTempCW As Double
+#Region "dSExitTempC"
+    Dim dSExitTempCW As Double
 #End Region
-#Region "dEEastRaceTempK"
-    Dim dEEastRaceTempKW As Double
+#Region "dEExitTempK"
+    Dim dEExitTempKW As Double
 #End Region
-#Region "dSEastRaceTempK"
-    Dim dSEastRaceTempKW As Double
+#Region "dSExitTempK"
+    Dim dSExitTempKW As Double
 #End Region
 #Region "dEOperatingVolume"
     Dim dEOperatingVolumeW As Double
@@ -1012,17 +1012,17 @@ Public Class CounterFlowWorker
 #Region "dSSaturationHumidity"
     Dim dSSaturationHumidityS As Double
 #End Region
-#Region "dEEastRaceTempC"
-    Dim dEEastRaceTempCS As Double
+#Region "dEExitTempC"
+    Dim dEExitTempCS As Double
 #End Region
-#Region "dSEastRaceTempC"
-    Dim dSEastRaceTempCS As Double
+#Region "dSExitTempC"
+    Dim dSExitTempCS As Double
 #End Region
-#Region "dEEastRaceTempK"
-    Dim dEEastRaceTempKS As Double
+#Region "dEExitTempK"
+    Dim dEExitTempKS As Double
 #End Region
-#Region "dSEastRaceTempK"
-    Dim dSEastRaceTempKS As Double
+#Region "dSExitTempK"
+    Dim dSExitTempKS As Double
 #End Region
 #Region "dEOperatingVolume"
     Dim dEOperatingVolumeS As Double
@@ -1702,32 +1702,32 @@ Public Class CounterFlowWorker
         ' Reported outlet temperature: the wet result when condensing, the dry one otherwise.
         ' The humidity, volume and enthalpy values below all depend on this choice.
         If bSCondDewPointW Or bSCapNonCondensingW Then
-            dSEastRaceTempCW = dSOutletTempWetW
+            dSExitTempCW = dSOutletTempWetW
         Else
-            dSEastRaceTempCW = dSOutletTempDryCW
+            dSExitTempCW = dSOutletTempDryCW
         End If
 
         If bECondDewPointW Or bECapNonCondensingW Then
-            dEEastRaceTempCW = dEOutletTemoWetCW
+            dEExitTempCW = dEOutletTemoWetCW
         Else
-            dEEastRaceTempCW = dEOutletTempDryCW
+            dEExitTempCW = dEOutletTempDryCW
         End If
 
-        dSEastRaceTempKW = 273.15 + dSEastRaceTempCW
-        dEEastRaceTempKW = 273.15 + dEEastRaceTempCW
+        dSExitTempKW = 273.15 + dSExitTempCW
+        dEExitTempKW = 273.15 + dEExitTempCW
 
         ' Recomputed at the reported outlet temperature; this replaces the value obtained from
         ' Metningstrykk above.
-        If dSEastRaceTempCW > 0 Then
-            dSSaturationPressureTempW = dPressureP * 10 ^ (dKb1 - dKb2 / dSEastRaceTempKW - dKb3 * Math.Log(dSEastRaceTempKW, 10) - dKb4 * 10 ^ (-dSEastRaceTempKW / dKb5) + dKb6 * 10 ^ (-dKb7 / dSEastRaceTempKW))
+        If dSExitTempCW > 0 Then
+            dSSaturationPressureTempW = dPressureP * 10 ^ (dKb1 - dKb2 / dSExitTempKW - dKb3 * Math.Log(dSExitTempKW, 10) - dKb4 * 10 ^ (-dSExitTempKW / dKb5) + dKb6 * 10 ^ (-dKb7 / dSExitTempKW))
         Else
-            dSSaturationPressureTempW = dPressureP * 10 ^ (-dKs1 - dKs2 / dSEastRaceTempKW + dKs3 * Math.Log(dSEastRaceTempKW, 10) - dSEastRaceTempKW / dKs4)
+            dSSaturationPressureTempW = dPressureP * 10 ^ (-dKs1 - dKs2 / dSExitTempKW + dKs3 * Math.Log(dSExitTempKW, 10) - dSExitTempKW / dKs4)
         End If
 
-        If dEEastRaceTempCW > 0 Then
-            dESaturationPressureTempW = dPressureP * 10 ^ (dKb1 - dKb2 / dEEastRaceTempKW - dKb3 * Math.Log(dEEastRaceTempKW, 10) - dKb4 * 10 ^ (-dEEastRaceTempKW / dKb5) + dKb6 * 10 ^ (-dKb7 / dEEastRaceTempKW))
+        If dEExitTempCW > 0 Then
+            dESaturationPressureTempW = dPressureP * 10 ^ (dKb1 - dKb2 / dEExitTempKW - dKb3 * Math.Log(dEExitTempKW, 10) - dKb4 * 10 ^ (-dEExitTempKW / dKb5) + dKb6 * 10 ^ (-dKb7 / dEExitTempKW))
         Else
-            dESaturationPressureTempW = dPressureP * 10 ^ (-dKs1 - dKs2 / dEEastRaceTempKW + dKs3 * Math.Log(dEEastRaceTempKW, 10) - dEEastRaceTempKW / dKs4)
+            dESaturationPressureTempW = dPressureP * 10 ^ (-dKs1 - dKs2 / dEExitTempKW + dKs3 * Math.Log(dEExitTempKW, 10) - dEExitTempKW / dKs4)
         End If
 
         If bECondDewPointW Or bECapNonCondensingW Then
@@ -1743,8 +1743,8 @@ Public Class CounterFlowWorker
 
         ' Outlet volume flow: standard flow × 1.2 over the density at outlet temperature and
         ' moisture. The 1.2 applies whatever iBaseMode is.
-        dSOperatingVolumeW = (dSStdAirW * 1.2) / (dPressureP * (1 + dSOutletMoistureW) / (1 + 1.6078 * dSOutletMoistureW) / (287.055 * dSEastRaceTempKW))
-        dEOperatingVolumeW = (dEStdAirW * 1.2) / (dPressureP * (1 + dEOutletMoistureW) / (1 + 1.6078 * dEOutletMoistureW) / (287.055 * dEEastRaceTempKW))
+        dSOperatingVolumeW = (dSStdAirW * 1.2) / (dPressureP * (1 + dSOutletMoistureW) / (1 + 1.6078 * dSOutletMoistureW) / (287.055 * dSExitTempKW))
+        dEOperatingVolumeW = (dEStdAirW * 1.2) / (dPressureP * (1 + dEOutletMoistureW) / (1 + 1.6078 * dEOutletMoistureW) / (287.055 * dEExitTempKW))
 
         dSRHumidityW = 100 * (dSOutletMoistureW * dPressureP / (dSOutletMoistureW + 0.62198) / dSSaturationPressureTempW)
         dERHumidityW = 100 * (dEOutletMoistureW * dPressureP / (dEOutletMoistureW + 0.62198) / dESaturationPressureTempW)
@@ -1756,8 +1756,8 @@ Public Class CounterFlowWorker
 
         ' Outlet enthalpies recomputed from the reported temperature and moisture. These
         ' replace the branch values above and are what CreateResult reports.
-        dSDryEnthalpyW = (1.006 * dSEastRaceTempCW + dSOutletMoistureW * (2501 + 1.8 * dSEastRaceTempCW))
-        dEDryEnthalpyW = (1.006 * dEEastRaceTempCW + dEOutletMoistureW * (2501 + 1.8 * dEEastRaceTempCW))
+        dSDryEnthalpyW = (1.006 * dSExitTempCW + dSOutletMoistureW * (2501 + 1.8 * dSExitTempCW))
+        dEDryEnthalpyW = (1.006 * dEExitTempCW + dEOutletMoistureW * (2501 + 1.8 * dEExitTempCW))
 
         ' Pressure drop = units in series × FactorDP × 30 × v^1.4. Example: one unit, factor 1
         ' and 2 m/s give about 79.
@@ -2192,30 +2192,30 @@ Public Class CounterFlowWorker
 
 
         If bSCondDewPointS Or bSCapNonCondensingS Then
-            dSEastRaceTempCS = dSOutletTemoWetCS
+            dSExitTempCS = dSOutletTemoWetCS
         Else
-            dSEastRaceTempCS = dSOutletTempDryCS
+            dSExitTempCS = dSOutletTempDryCS
         End If
 
         If bECondDewPointS Or bECapNonCondensingS Then
-            dEEastRaceTempCS = dEOutletTempWetS
+            dEExitTempCS = dEOutletTempWetS
         Else
-            dEEastRaceTempCS = dEOutletTempDryCS
+            dEExitTempCS = dEOutletTempDryCS
         End If
 
-        dSEastRaceTempKS = 273.15 + dSEastRaceTempCS
-        dEEastRaceTempKS = 273.15 + dEEastRaceTempCS
+        dSExitTempKS = 273.15 + dSExitTempCS
+        dEExitTempKS = 273.15 + dEExitTempCS
 
 
-        If dSEastRaceTempCS > 0 Then
-            dSSaturationPressureTempS = dPressureP * 10 ^ (dKb1 - dKb2 / dSEastRaceTempKS - dKb3 * Math.Log(dSEastRaceTempKS, 10) - dKb4 * 10 ^ (-dSEastRaceTempKS / dKb5) + dKb6 * 10 ^ (-dKb7 / dSEastRaceTempKS))
+        If dSExitTempCS > 0 Then
+            dSSaturationPressureTempS = dPressureP * 10 ^ (dKb1 - dKb2 / dSExitTempKS - dKb3 * Math.Log(dSExitTempKS, 10) - dKb4 * 10 ^ (-dSExitTempKS / dKb5) + dKb6 * 10 ^ (-dKb7 / dSExitTempKS))
         Else
-            dSSaturationPressureTempS = dPressureP * 10 ^ (-dKs1 - dKs2 / dSEastRaceTempKS + dKs3 * Math.Log(dSEastRaceTempKS, 10) - dSEastRaceTempKS / dKs4)
+            dSSaturationPressureTempS = dPressureP * 10 ^ (-dKs1 - dKs2 / dSExitTempKS + dKs3 * Math.Log(dSExitTempKS, 10) - dSExitTempKS / dKs4)
         End If
-        If dEEastRaceTempCS > 0 Then
-            dESaturationPressureTempS = dPressureP * 10 ^ (dKb1 - dKb2 / dEEastRaceTempKS - dKb3 * Math.Log(dEEastRaceTempKS, 10) - dKb4 * 10 ^ (-dEEastRaceTempKS / dKb5) + dKb6 * 10 ^ (-dKb7 / dEEastRaceTempKS))
+        If dEExitTempCS > 0 Then
+            dESaturationPressureTempS = dPressureP * 10 ^ (dKb1 - dKb2 / dEExitTempKS - dKb3 * Math.Log(dEExitTempKS, 10) - dKb4 * 10 ^ (-dEExitTempKS / dKb5) + dKb6 * 10 ^ (-dKb7 / dEExitTempKS))
         Else
-            dESaturationPressureTempS = dPressureP * 10 ^ (-dKs1 - dKs2 / dEEastRaceTempKS + dKs3 * Math.Log(dEEastRaceTempKS, 10) - dEEastRaceTempKS / dKs4)
+            dESaturationPressureTempS = dPressureP * 10 ^ (-dKs1 - dKs2 / dEExitTempKS + dKs3 * Math.Log(dEExitTempKS, 10) - dEExitTempKS / dKs4)
         End If
 
         If bSCondDewPointS Or bSCapNonCondensingS Then
@@ -2228,12 +2228,12 @@ Public Class CounterFlowWorker
 
         ' The exhaust water content never changes in summer.
         dEOutletMoistureS = dEWaterVCS
-        dSOperatingVolumeS = (dSStdAirS * 1.2) / (dPressureP * (1 + dSOutletMoistureS) / (1 + 1.6078 * dSOutletMoistureS) / (287.055 * dSEastRaceTempKS))
-        dEOperatingVolumeS = (dEStdAirS * 1.2) / (dPressureP * (1 + dEOutletMoistureS) / (1 + 1.6078 * dEOutletMoistureS) / (287.055 * dEEastRaceTempKS))
+        dSOperatingVolumeS = (dSStdAirS * 1.2) / (dPressureP * (1 + dSOutletMoistureS) / (1 + 1.6078 * dSOutletMoistureS) / (287.055 * dSExitTempKS))
+        dEOperatingVolumeS = (dEStdAirS * 1.2) / (dPressureP * (1 + dEOutletMoistureS) / (1 + 1.6078 * dEOutletMoistureS) / (287.055 * dEExitTempKS))
         dSRHumidityS = 100 * (dSOutletMoistureS * dPressureP / (dSOutletMoistureS + 0.62198) / dSSaturationPressureTempS)
         dERHumidityS = 100 * (dEOutletMoistureS * dPressureP / (dEOutletMoistureS + 0.62198) / dESaturationPressureTempS)
-        dSDryEnthalpyS = (1.006 * dSEastRaceTempCS + dSOutletMoistureS * (2501 + 1.8 * dSEastRaceTempCS))
-        dEDryEnthalpyS = (1.006 * dEEastRaceTempCS + dEOutletMoistureS * (2501 + 1.8 * dEEastRaceTempCS))
+        dSDryEnthalpyS = (1.006 * dSExitTempCS + dSOutletMoistureS * (2501 + 1.8 * dSExitTempCS))
+        dEDryEnthalpyS = (1.006 * dEExitTempCS + dEOutletMoistureS * (2501 + 1.8 * dEExitTempCS))
         dSCondensationS = (dSWaterVCS - dSOutletMoistureS) * dSPowerDryS
         dECondensationS = (dEWaterVCS - dEOutletMoistureS) * dEPowerDryS
 
@@ -2366,8 +2366,8 @@ Public Class CounterFlowWorker
                 .OAirmassZL1 = Helper.RMe(dSMassesstromtotW, 0)
                 .OAirRfaZL1 = Helper.RMe(dSRHumidityW, 0)
                 .OAirRfaAL1 = Helper.RMe(dERHumidityW, 0)
-                .OAirTlaZL1 = Helper.RMe(dSEastRaceTempCW, 2)
-                .OAirTlaAL1 = Helper.RMe(dEEastRaceTempCW, 2)
+                .OAirTlaZL1 = Helper.RMe(dSExitTempCW, 2)
+                .OAirTlaAL1 = Helper.RMe(dEExitTempCW, 2)
                 .OAirTleZL1 = .IAirTleZL1
                 .OAirTleAL1 = .IAirTleAL1
                 .OAirRfeZL1 = .IAirRfeZL1
@@ -2411,8 +2411,8 @@ Public Class CounterFlowWorker
                 .OAirmassZL2 = Helper.RMe(dSMassesstromtotS, 0)
                 .OAirRfaZL2 = Helper.RMe(dSRHumidityS, 0)
                 .OAirRfaAL2 = Helper.RMe(dERHumidityS, 0)
-                .OAirTlaZL2 = Helper.RMe(dSEastRaceTempCS, 2)
-                .OAirTlaAL2 = Helper.RMe(dEEastRaceTempCS, 2)
+                .OAirTlaZL2 = Helper.RMe(dSExitTempCS, 2)
+                .OAirTlaAL2 = Helper.RMe(dEExitTempCS, 2)
                 .OAirTleZL2 = .IAirTleZL2
                 .OAirTleAL2 = .IAirTleAL2
                 .OAirRfeZL2 = .IAirRfeZL2

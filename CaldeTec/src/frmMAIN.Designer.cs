@@ -490,7 +490,7 @@ public partial class frmMAIN : System.Windows.Forms.Form
     internal PanelControl panInputData1, panInputData2, panInputDataWinter, panInputDataSummer, panOutputData1, panOutputDataWinter, panOutputDataSummer, panOutputDataUnits, panOutputdataWinter308;
     internal ComboBoxEdit cmbExchanger_Type;
     internal CheckEdit chkBypass;
-    internal LabelControl lbl001, lbl002, lblApplicationCulture;
+    internal LabelControl lblMinimumWidth, lblMaxBuildWidth, lblApplicationCulture;
     internal ListBoxControl lbxWisselaars;
     internal SimpleButton btnShow_FlyPopUp, btnClose_FlyPopUp, btnCopyAirflowToAll, btnCopyAirMassflowToAll, btnDefaultWaarden, btnBar_ProgramSettings, btnBar_WebSite, btnProgramUpdate, btnProgrammaInfo;
     internal FlyoutPanel FlyoutPanel1;
@@ -572,7 +572,7 @@ public partial class frmMAIN : System.Windows.Forms.Form
         panInputData1 = Pan(this, nameof(panInputData1), 301, 44, 485, 288);
         LabelControl73 = Put(panInputData1, new LabelControl(), nameof(LabelControl73), 8, 11, 0, 0, "Exchanger type");
         cmbExchanger_Type = Put(panInputData1, new ComboBoxEdit(), nameof(cmbExchanger_Type), 120, 8, 120, 0, "");
-        lbl002 = Put(panInputData1, new LabelControl(), nameof(lbl002), 250, 11, 0, 0, "max build width = ");
+        lblMaxBuildWidth = Put(panInputData1, new LabelControl(), nameof(lblMaxBuildWidth), 250, 11, 0, 0, "max build width = ");
         Lbl(panInputData1, 8, 36, "Propose type");
         chkProposeType_TS = Chk(panInputData1, nameof(chkProposeType_TS), 120, 36, 55, "TS");
         chkProposeType_TSK = Chk(panInputData1, nameof(chkProposeType_TSK), 180, 36, 55, "TSK");
@@ -581,7 +581,7 @@ public partial class frmMAIN : System.Windows.Forms.Form
         chkProposeType_GSK = Chk(panInputData1, nameof(chkProposeType_GSK), 360, 36, 55, "GSK");
         Lbl(panInputData1, 8, 64, "Available width (mm)");
         txtAvailableWidth = Txt(panInputData1, nameof(txtAvailableWidth), 170, 64);
-        lbl001 = Put(panInputData1, new LabelControl(), nameof(lbl001), 250, 67, 0, 0, "minimum width = ");
+        lblMinimumWidth = Put(panInputData1, new LabelControl(), nameof(lblMinimumWidth), 250, 67, 0, 0, "minimum width = ");
         Lbl(panInputData1, 8, 92, "Exchanger width (mm)");
         txtExchanger_Width = Txt(panInputData1, nameof(txtExchanger_Width), 170, 92);
         Lbl(panInputData1, 250, 92, "Quantity");

@@ -404,7 +404,7 @@ namespace CaldeTec
                                         WTWX_Hoogte = Conversions.ToDouble(typeArray[2]);
                                         WTWX_OpeningsHoogte = Conversions.ToDouble(typeArray[3]);
                                         WTWX_MaxBreedte = Conversions.ToDouble(typeArray[4]);
-                                        lbl002.Text = "max build width = " + Conversions.ToString(WTWX_MaxBreedte) + " mm";
+                                        lblMaxBuildWidth.Text = "max build width = " + Conversions.ToString(WTWX_MaxBreedte) + " mm";
                                         WisselaarFactor = Conversions.ToInteger(typeArray[5]);
                                         foundWisselaar = true;
                                         break;

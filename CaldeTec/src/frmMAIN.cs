@@ -243,7 +243,7 @@ namespace CaldeTec
             // designer text must parse as numbers, or Load throws.
             CalculeerByPassDikte(chkBypass.CheckState != CheckState.Unchecked, Conversions.ToDouble(txtBypass_MaxAirVelocity.Text), checked((int)Math.Round(Conversions.ToDouble(txtBypass_Height.Text))));
             blnIsLoading = false;
-            lbl001.Text = "minimum width = " + Conversions.ToString(My.MySettingsProperty.Settings.Wisselaar_MinimaleBreedte);
+            lblMinimumWidth.Text = "minimum width = " + Conversions.ToString(My.MySettingsProperty.Settings.Wisselaar_MinimaleBreedte);
             lblApplicationCulture.Text = System.Threading.Thread.CurrentThread.CurrentCulture.ToString();
             // The default air density of 1.2 is formatted with the current culture, so the text
             // shows a decimal comma on cultures that use one.
@@ -269,7 +269,7 @@ namespace CaldeTec
             WTWX_Hoogte = Conversions.ToDouble(Data[2]);
             WTWX_OpeningsHoogte = Conversions.ToDouble(Data[3]);
             WTWX_MaxBreedte = Conversions.ToDouble(Data[4]);
-            lbl002.Text = "max build width = " + Conversions.ToString(WTWX_MaxBreedte) + " mm";
+            lblMaxBuildWidth.Text = "max build width = " + Conversions.ToString(WTWX_MaxBreedte) + " mm";
             // Conversions.ToInteger rounds a fractional field rather than rejecting it, and it
             // throws on text that is not numeric.
             WisselaarFactor = Conversions.ToInteger(Data[5]);

@@ -22,7 +22,7 @@ namespace CaldeTec.Tests
             f.cmbExchanger_Type.SelectedIndex = types.FindIndex(t => t.StartsWith("TSK-800;"));
             Handler(f, "cmbExchanger_Type_SelectedIndexChanged");
             Assert.Equal(new[] { 1131d, 900d, 800d }, new[] { Get<double>(f, "WTWX_Lengte"), Get<double>(f, "WTWX_Hoogte"), Get<double>(f, "WTWX_OpeningsHoogte") });
-            Assert.Equal("max build width = 1500 mm", f.lbl002.Text);
+            Assert.Equal("max build width = 1500 mm", f.lblMaxBuildWidth.Text);
             Assert.Equal(2, Get<int>(f, "WisselaarFactor"));
             Assert.Equal(Data_ProgramSettings.WisselaarModel.TSK, Get<Data_ProgramSettings>(f, "_ProgramSettings").CalculationType);
         }

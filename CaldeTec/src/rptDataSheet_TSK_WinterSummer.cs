@@ -11,7 +11,7 @@ namespace CaldeTec
         /// Backing store for the exchanger property. It is typed as Object, so any value, including
         /// null, is stored without a type check.
         /// </summary>
-        private Object exchanger_W;
+        private Object _exchanger;
         /// <summary>
         /// The exchanger whose selection this data sheet shows. Consumers must cast it to the
         /// concrete type themselves, and a wrong type fails only at that cast, not here.
@@ -20,13 +20,13 @@ namespace CaldeTec
         {
             get
             {
-                return exchanger_W;
+                return _exchanger;
             }
             // The setter only stores the reference; setting it does not refresh or rebind any
             // label or cell below.
             set
             {
-                exchanger_W = value;
+                _exchanger = value;
             }
         }
         /// <summary>

@@ -1,10 +1,3 @@
-#pragma warning disable BC42016
-#pragma warning disable BC42017
-#pragma warning disable BC42018
-#pragma warning disable BC42019
-#pragma warning disable BC42032
-#pragma warning disable BC42353
-#pragma warning disable BC42355
 namespace CaldeTec {
 public partial class rptDataSheet_TSK_Summer : DevExpress.XtraReports.UI.XtraReport {
 	public Data_Exchanger exchanger { get; set; }
@@ -160,10 +153,3 @@ public partial class rptDataSheet_TSK_Summer : DevExpress.XtraReports.UI.XtraRep
 	internal virtual DevExpress.XtraReports.UI.XRLabel XrLabel27 { get; set; }
 }
 }
-#pragma warning restore BC42016
-#pragma warning restore BC42017
-#pragma warning restore BC42018
-#pragma warning restore BC42019
-#pragma warning restore BC42032
-#pragma warning restore BC42353
-#pragma warning restore BC42355

@@ -435,7 +435,7 @@ namespace CaldeTec
 
             set
             {
-                _exchanger = RuntimeHelpers.GetObjectValue(value);
+                _exchanger = value;
             }
         }
         private object _exchanger;

@@ -52,10 +52,7 @@ namespace CaldeTec
             }
             set
             {
-                // RuntimeHelpers.GetObjectValue returns a boxed copy when the value is a boxed
-                // value type, so the stored exchanger is never an alias that later changes through
-                // the caller's box; reference types pass through unchanged.
-                _exchanger = RuntimeHelpers.GetObjectValue(value);
+                _exchanger = value;
             }
         }
     }
